@@ -123,8 +123,8 @@ Public Class CFaktura
     Public ReadOnly Property AuftragOLEDBPfad() As String
         Get
             ' The trailing semicolon lets the password segment be appended directly. For example,
-            ' a folder of C:\App gives "...Data Source=C:\App\Adressen.MDB;".
-            Return "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & _AuftragPfad & "\Adressen.MDB;"
+            ' a folder of C:\App gives "...Data Source=C:\App\Adressen.mdb;".
+            Return "Provider=Microsoft.Jet.OLEDB.4.0;" & "Data Source=" & _AuftragPfad & "\Adressen.mdb;"
         End Get
     End Property
 

@@ -274,7 +274,7 @@ Public Class CKunden
             End If
         End Try
     End Sub
-    Public Shared Function LadeKundenFilter(ByVal cSql As String, ByVal cMember As String, ByRef CmbHidden1, ByRef Cmb1, ByRef CmbHidden2, ByRef Cmb2) As Boolean
+    Public Shared Function LadeKundenFilter(ByVal cSql As String, ByVal cMember As String, ByRef CmbHidden1 As Object, ByRef Cmb1 As Object, ByRef CmbHidden2 As Object, ByRef Cmb2 As Object) As Boolean
         Dim bReturn As Boolean = False
         Dim kundenFilterConn As New OleDb.OleDbConnection
         Dim kundenFilterCmd As New OleDb.OleDbCommand
@@ -327,7 +327,7 @@ Public Class CKunden
         End Try
         Return bReturn
     End Function
-    Public Shared Function SucheKundenOhneVorgang(ByVal cSql As String, ByRef LstBox, ByVal lAuftrag As Boolean) As Boolean
+    Public Shared Function SucheKundenOhneVorgang(ByVal cSql As String, ByRef LstBox As Object, ByVal lAuftrag As Boolean) As Boolean
         Dim bReturn As Boolean = False
         Dim KundenFilterConn As New OleDb.OleDbConnection
         Dim KundenFilterCmd As New OleDb.OleDbCommand

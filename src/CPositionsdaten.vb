@@ -20,7 +20,7 @@ Public Class CPositionsdaten
         Get
             ' The string ends in a semicolon so that the Jet password setting can be appended
             ' directly after it, as the connection below and LadeAuswahl do.
-            PositionenOLEDBPfad = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _PositionenPfad & "\Adressen.MDB;"
+            PositionenOLEDBPfad = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _PositionenPfad & "\Adressen.mdb;"
         End Get
     End Property
 
@@ -119,7 +119,7 @@ Public Class CPositionsdaten
     ''' Fills a combo box from cSql. Entry 0 is always blank and the query rows follow in reader
     ''' order. Returns the combo itself on success and an empty string on failure.
     ''' </summary>
-    Public Function LadeAuswahl(ByRef Cmb, ByVal cSql As String)
+    Public Function LadeAuswahl(ByRef Cmb As Object, ByVal cSql As String)
 
         Dim conn As New OleDbConnection(_ConnStr & "JET OLEDB:Database Password=<DB_PASSWORD>")
         Dim cmd As New OleDbCommand
@@ -1097,16 +1097,16 @@ Public Class CPositionsdaten
     ''' are converted to and from text.
     ''' </summary>
     Private Sub BindePositionenIntern(ByVal ds As System.Data.DataSet, _
-                                       ByVal InternerBestCode, _
-                                       ByVal TatsMenge, _
-                                       ByVal ExternerBestCode, _
-                                       ByVal KdId, _
-                                       ByVal AnsId, _
-                                       ByVal KalkulationsID, _
-                                       ByVal ArtikelID, _
-                                       ByVal VerfolgId, _
-                                       ByVal StuecklistenID, _
-                                       ByVal PosId)
+                                       ByVal InternerBestCode As Object, _
+                                       ByVal TatsMenge As Object, _
+                                       ByVal ExternerBestCode As Object, _
+                                       ByVal KdId As Object, _
+                                       ByVal AnsId As Object, _
+                                       ByVal KalkulationsID As Object, _
+                                       ByVal ArtikelID As Object, _
+                                       ByVal VerfolgId As Object, _
+                                       ByVal StuecklistenID As Object, _
+                                       ByVal PosId As Object)
 
         '0. Binden
         InternerBestCode.DataBindings.Add(New System.Windows.Forms.Binding("Text", ModStart.Positionen.bs_InternePositionsdaten, "InternerBestCode", True))
@@ -1220,16 +1220,16 @@ Public Class CPositionsdaten
     ''' passed.
     ''' </summary>
     Private Sub SichereNeuZeileImDGV(ByVal ds As System.Data.DataSet, _
-                            ByVal InternerBestCode, _
-                            ByVal TatsMenge, _
-                            ByVal ExternerBestCode, _
-                            ByVal KdId, _
-                            ByVal AnsId, _
-                            ByVal KalkulationsID, _
-                            ByVal ArtikelID, _
-                            ByVal VerfolgId, _
-                            ByVal StuecklistenID, _
-                            ByVal PosId)
+                            ByVal InternerBestCode As Object, _
+                            ByVal TatsMenge As Object, _
+                            ByVal ExternerBestCode As Object, _
+                            ByVal KdId As Object, _
+                            ByVal AnsId As Object, _
+                            ByVal KalkulationsID As Object, _
+                            ByVal ArtikelID As Object, _
+                            ByVal VerfolgId As Object, _
+                            ByVal StuecklistenID As Object, _
+                            ByVal PosId As Object)
 
 
         ' **************************************************************
@@ -1383,7 +1383,7 @@ Public Class CPositionsdaten
     ''' start a new main number. ErsteMarkierteZeile and LetzteMarkierteZeile receive the lower and
     ''' upper index of the range. Returns False and shows the message on error.
     ''' </summary>
-    Public Function MakierteZeile(ByVal DGVPositionsdaten, ByRef NeuerNummer() As Integer) As Boolean
+    Public Function MakierteZeile(ByVal DGVPositionsdaten As Object, ByRef NeuerNummer() As Integer) As Boolean
         Dim row As DataGridViewRow
         Dim Deletezeile As Integer
         Dim n_row As Integer

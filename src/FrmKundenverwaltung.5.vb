@@ -284,8 +284,8 @@ Partial Public Class FrmKundenverwaltung
     End Sub
 
     Private Sub ImportDatenbankToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportDatenbankToolStripMenuItem.Click
-        ' The import always targets Adressen.Mdb in the application folder.
-        Dim cKopierPfad As String = My.Application.Info.DirectoryPath & "\Adressen.Mdb"
+        ' The import always targets Adressen.mdb in the application folder.
+        Dim cKopierPfad As String = My.Application.Info.DirectoryPath & "\Adressen.mdb"
         Dim ImportAdressPfad As String = Nothing
         Try
             If OFDlg_MDB.ShowDialog = Windows.Forms.DialogResult.OK Then
@@ -293,7 +293,7 @@ Partial Public Class FrmKundenverwaltung
 
                 ' VB compares Nothing as "", so this only checks for a non-empty path.
                 If ImportAdressPfad <> Nothing Then
-                    ' A copy happens only when Adressen.Mdb already exists and the user confirms.
+                    ' A copy happens only when Adressen.mdb already exists and the user confirms.
                     ' Otherwise nothing is imported.
                     If FileExist(cKopierPfad) Then
                         If MsgBox("Soll die bestehende Datenbank überschrieben werden", MsgBoxStyle.YesNo, "") = MsgBoxResult.Yes Then

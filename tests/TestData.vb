@@ -1,0 +1,32 @@
+Imports System.IO
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' Makes Adressen.mdb in the program's folder (the test output folder) from the shipped schema
+''' plus the tests' own rows, and starts the program's windows as the program does.
+''' </summary>
+Friend Module TestData
+    Friend ReadOnly Ordner As String = Global.InfoSystem.My.MyProject.Application.Info.DirectoryPath
+
+    Friend Sub NeueDatenbank(Optional ByVal datei As String = "Adressen.mdb")
+        Dim pfad As String = Path.Combine(Ordner, datei)
+        File.Delete(pfad)
+        Using conn As New SqliteConnection("Data Source=" & pfad)
+            conn.Open()
+            Dim sql As String = File.ReadAllText(Path.Combine(Ordner, "Adressen.sql")) & File.ReadAllText(Path.Combine(Ordner, "TestData.sql"))
+            Using cmd As New SqliteCommand(sql, conn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>A fresh database and the main window, which opens the customer window.</summary>
+    Friend Function Starte() As FrmKundenverwaltung
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            f.Dispose()
+        Next
+        NeueDatenbank()
+        Global.InfoSystem.My.MyProject.Forms.MDIStart.Show()
+        Return CType(Global.InfoSystem.My.MyProject.Forms.MDIStart.MdiChildren(0), FrmKundenverwaltung)
+    End Function
+End Module
