@@ -72,6 +72,8 @@ Public Class CAnsprechpartner
             da_Ansprechpartner.Fill(dt_Ansprechpartner)
             APartner.conn.Close()
 
+            ' Kept inside the new list, as .NET does on a reload; Mono's CurrencyManager throws instead.
+            bs_Ansprechpartner.Position = Math.Min(bs_Ansprechpartner.Position, dt_Ansprechpartner.Rows.Count - 1)
             bs_Ansprechpartner.DataSource = dt_Ansprechpartner
             ' A new view on every load; views taken earlier still point at the previous table.
             APartner.dv_Ansprechpartner = New DataView(APartner.dt_Ansprechpartner)

@@ -260,6 +260,8 @@ Public Class CKunden
             Kundenstamm.conn.Open()
             da_KdStamm.Fill(dt_KdStamm)
             Kundenstamm.conn.Close()
+            ' Kept inside the new list, as .NET does on a reload; Mono's CurrencyManager throws instead.
+            bs_KdStamm.Position = Math.Min(bs_KdStamm.Position, dt_KdStamm.Rows.Count - 1)
             bs_KdStamm.DataSource = dt_KdStamm
             Kundenstamm.dv_KdStamm = New DataView(Kundenstamm.dt_KdStamm)
         Catch ex As Exception
@@ -346,6 +348,8 @@ Public Class CKunden
                 ' The grid stays hidden while rows are added. It is shown again only after the
                 ' loop finishes, so after an error it remains hidden.
                 .visible = False
+                ' Emptied first, so that a new search does not write over the rows of the last one.
+                .Rows.Clear()
                 ' These column names are the keys used by the cell lookups below.
                 .ColumnCount = 7
                 .Columns(0).HeaderText = "Firma"
@@ -355,7 +359,7 @@ Public Class CKunden
                 .Columns(2).HeaderText = "Strasse"
                 .Columns(2).Name = "Strasse"
                 .Columns(3).HeaderText = "PLZ"
-                .Columns(3).Name = "PLZ"
+                .Columns(3).Name = "Plz"
                 .Columns(4).HeaderText = "Ort"
                 .Columns(4).Name = "Ort"
                 .Columns(5).HeaderText = "Land"
@@ -374,12 +378,11 @@ Public Class CKunden
                     ' number of customers read.
                     If KeinKundenVorgang(KundenFilterReader.Item("ID").ToString, lAuftrag) Then
                         LstBox.Rows.Add()
-                        ' nRow counts only the rows added in this call. The grid must be empty on
-                        ' entry, or the values land in rows that existed before.
+                        ' nRow counts the rows added in this call; the grid was emptied above.
                         LstBox.Rows(nRow).Cells("Firma").Value = RTrim(KundenFilterReader.Item("FIRMA"))
                         LstBox.Rows(nRow).Cells("Zusatz_1").Value = RTrim(KundenFilterReader.Item("Zusatz_1"))
                         LstBox.Rows(nRow).Cells("Strasse").Value = RTrim(KundenFilterReader.Item("Strasse"))
-                        LstBox.Rows(nRow).Cells("PLZ").Value = RTrim(KundenFilterReader.Item("PLZ"))
+                        LstBox.Rows(nRow).Cells("Plz").Value = RTrim(KundenFilterReader.Item("PLZ"))
                         LstBox.Rows(nRow).Cells("ORT").Value = RTrim(KundenFilterReader.Item("ORT"))
                         LstBox.Rows(nRow).Cells("LAND").Value = RTrim(KundenFilterReader.Item("LAND"))
                         ' ID is stored as trimmed text. It is not kept as a number.

@@ -90,6 +90,8 @@ Public Class CKundeninfo
             KdInfo.da_KdInfo.Fill(KdInfo.dt_KdInfo)
             KdInfo.conn.Close()
 
+            ' Kept inside the new list, as .NET does on a reload; Mono's CurrencyManager throws instead.
+            KdInfo.bs_KdInfo.Position = Math.Min(KdInfo.bs_KdInfo.Position, KdInfo.dt_KdInfo.Rows.Count - 1)
             KdInfo.bs_KdInfo.DataSource = KdInfo.dt_KdInfo
             KdInfo.dv_KdInfo = New DataView(KdInfo.dt_KdInfo)
         Catch ex As Exception

@@ -221,6 +221,8 @@ Partial Public Class FrmKundenverwaltung
                                 cFilter = cFilter & CLogisch2 & " " & CmbHiddenSuKunde2.Text & "  ='" & TxtSuSuchbegriff2.Text.Replace("'", "''") & "'"
 
                         End Select
+                        ' Bracketed, so that "oder" does not reach past the conditions the filter is joined to.
+                        cFilter = "(" & cFilter & ")"
 
                     End If
                 End If
@@ -353,6 +355,7 @@ Partial Public Class FrmKundenverwaltung
         CmbOperator1.Items.Add("==")
         CmbOperator1.SelectedIndex = 0
 
+        CmbOperator2.Items.Clear()
         CmbOperator2.Items.Add("=")
         CmbOperator2.Items.Add("mit Joker")
         CmbOperator2.Items.Add("<>")

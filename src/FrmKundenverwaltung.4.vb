@@ -246,6 +246,8 @@ Partial Public Class FrmKundenverwaltung
                 ' contact list stays empty.
                 cSqlAnsp = "SELECT * FROM ANSPRECHPARTNER WHERE KDID=" & Convert.ToInt32(TxtKDID.Text) & " ORDER BY NAME"
                 APartner.cAnsprechpartnerDataMember = "ANSPRECHPARTNER"
+                ' Unbound while the list is swapped: Mono's grid would otherwise add a blank row.
+                DGVAnsprechpartner.DataSource = Nothing
                 APartner.OeffneAnsprechpartner(cSqlAnsp, APartner.cAnsprechpartnerDataMember)
                 BindeAnsprechPartnerFelder()
                 APartner.dv_Ansprechpartner = New DataView(APartner.dt_Ansprechpartner)
@@ -357,6 +359,7 @@ Partial Public Class FrmKundenverwaltung
                 ' Same rule as for contacts: an empty KDID throws and ends in the message box.
                 cSqlKdInfo = "SELECT * FROM KUNDENINFO WHERE KDID=" & Convert.ToInt32(TxtKDID.Text) & " ORDER BY KATEGORIE"
                 KdInfo.cKdInfoDataMember = "KUNDENINFO"
+                DGVKundeninfo.DataSource = Nothing
                 KdInfo.OeffneKundeninfo(cSqlKdInfo, KdInfo.cKdInfoDataMember)
                 BindeKundeninfoFelder()
                 KdInfo.dv_KdInfo = New DataView(KdInfo.dt_KdInfo)

@@ -33,7 +33,8 @@ Public Class MDIStart
 
             End If
 
-            Dim newMDIChild As New FrmKundenverwaltung
+            ' The default instance, which FrmZoomKundeninfo writes the edited note back to.
+            Dim newMDIChild As FrmKundenverwaltung = FrmKundenverwaltung
             ' Set the Parent Form of the Child window.
             newMDIChild.MdiParent = Me
             ' Display the new form.

@@ -1,11 +1,13 @@
--- The tests' own rows, added to the shipped schema (Adressen.sql). Customer 1 is hidden.
+-- The tests' own rows, added to the shipped schema (Adressen.sql). Customers 1 and 7 are hidden.
 INSERT INTO KUNDENSTAMM (ID,KundenNr,ANREDE,Firma,Zusatz_1,Strasse,Plz,Ort,Land,LKUERZEL,Telefon,EMAIL,INTERNET,BRANCHE,AUSBLENDEN,KDID) VALUES
  (1,'K-001','Firma','Aaron Versteckt','','Geheimweg 9','80331','München','Deutschland','D','089-333','x@hidden.test','www.hidden.test','Handel',1,101),
  (2,'K-002','Firma','Alpha Maschinenbau','Werk 2','Hauptstr. 1','10115','Berlin','Deutschland','D','030-111','info@alpha.test','www.alpha.test','Maschinenbau',0,102),
  (3,'K-003','Firma','Beta Chemie','','Ringweg 5','20095','Hamburg','Deutschland','D','040-222','info@beta.test','www.beta.test','Chemie',0,103),
  (4,'K-004','Firma','Gamma Foods','Ltd.','High St 7','SW1','London','England','GB','+44-20','info@gamma.test','www.gamma.test','Food',0,104),
  (5,'K-005','Firma','Delta O''Neil','','Oak Rd 3','12345','Dublin','Irland','IRL','+353','d@delta.test','www.delta.test','Handel',0,105),
- (6,'K-006','Firma','Epsilon Bau','','Am Markt 1','50667','Köln','Deutschland','D','0221-6','e@eps.test','www.eps.test','Bau',0,106);
+ (6,'K-006','Firma','Epsilon Bau','','Am Markt 1','50667','Köln','Deutschland','D','0221-6','e@eps.test','www.eps.test','Bau',0,106),
+ (7,'K-007','Firma','Zeta Versteckt','','Weg 7','50667','Köln','Deutschland','D','0221-7','z@zeta.test','www.zeta.test','Bau',1,107);
+INSERT INTO KUNDENFILTER (Feldname,Text_de,Text_en,ANZEIGEN) VALUES ('KDID','KDID','Cust. int. ID',0);
 INSERT INTO ANSPRECHPARTNER (ANREDE,VORNAME,NAME,ABTEILUNG,Telefon,Fax,EMail,BRIEFANREDE,KDID) VALUES
  ('Herr','Hans','Meier','Einkauf','030-1','030-2','meier@alpha.test','Sehr geehrter Herr Meier',2),
  ('Frau','Eva','Albers','Technik','030-3','030-4','albers@alpha.test','Sehr geehrte Frau Albers',2),
