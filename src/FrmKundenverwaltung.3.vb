@@ -186,9 +186,8 @@ Partial Public Class FrmKundenverwaltung
                 If CmbLogisch1.Text <> "" Then
                     If TxtSuSuchbegriff2.Text = "" Then
                         Call MsgBox("Bitte geben Sie den Suchbegriff ein, Vorgang wird abgebrochen")
-                        ' Leaving here skips setting RowFilter and SqlFilter. The caller still
-                        ' appends cFilter, which at this point holds only the first criterion.
-                        Exit Sub
+                        ' The search goes on below with cFilter, which holds only the first
+                        ' criterion.
 
                     Else
                         ' Only "und" and "oder" are recognised. These literals must match the

@@ -14,6 +14,9 @@ Partial Public Class FrmKundenverwaltung
     Private Sub DGVMitVorgaengen_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVMitVorgaengen.CellDoubleClick
         UebergabeAnKundenFenster()
         TabConKundenstamm.SelectedTab = TPKundenstamm
+        ' Contacts and notes load only while their panel shows, so they follow the hit here.
+        SteuerungAnsprechpartner()
+        SteuerungKundeninfo()
     End Sub
 
     Private Sub DGVKdOhneVorgaenge_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVKdOhneVorgaenge.CellDoubleClick
@@ -21,6 +24,9 @@ Partial Public Class FrmKundenverwaltung
         ' up by its ID column in HoleKundenId.
         HoleKundenId()
         TabConKundenstamm.SelectedTab = TPKundenstamm
+        ' Contacts and notes load only while their panel shows, so they follow the hit here.
+        SteuerungAnsprechpartner()
+        SteuerungKundeninfo()
     End Sub
 
     ''' <summary>

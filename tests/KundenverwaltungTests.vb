@@ -108,6 +108,7 @@ Public Class KundenverwaltungTests
         Zelle(kv.DGVMitVorgaengen, 1, "OnCellDoubleClick")
         Assert.Same(kv.TPKundenstamm, kv.TabConKundenstamm.SelectedTab)
         Assert.Equal("Beta Chemie", kv.TxtFirma.Text)
+        Assert.Equal({"Messe"}, Zeilen(kv.DGVKundeninfo, "Kategorie"))
 
         Suche(kv, kv.RbAdrOheVorgang)
         kv.DGVKdOhneVorgaenge.CurrentCell = kv.DGVKdOhneVorgaenge.Rows(1).Cells(0)
