@@ -1012,7 +1012,10 @@ Public Class CPositionsdaten
             _ds = value
         End Set
     End Property
-    Private DGVTmp As New System.Windows.Forms.DataGridView()
+    ''' <summary>
+    ''' Never placed on a form, so it gets its own BindingContext; without one it lists no rows.
+    ''' </summary>
+    Private DGVTmp As New System.Windows.Forms.DataGridView() With {.BindingContext = New BindingContext()}
     'Namenskonventionen: 
     'beginnende Kleinbuchstaben message 'z.B.: m_ , _ , $ 
     'Ungarische Notation: var- u. Objektnotation Parameter des Attributs. 
@@ -1073,6 +1076,8 @@ Public Class CPositionsdaten
         dv = New DataView(dt_InternePositionsdaten)
         Try
             dv.RowFilter = cFilter
+            ' The view is the list itself, so the table name set by the loading is dropped first.
+            DGVTmp.DataMember = ""
             DGVTmp.DataSource = dv
 
             ' With adding allowed, as by default, the grid counts one empty row for new entries,

@@ -210,7 +210,7 @@ Public Class FrmAuftrage
         DGVAuftragsFormatierung()
     End Sub
 
-    Private Sub CmdStarteSuche_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CmdStarteSuche_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStarteSuche.Click
         SteuerungVerfolgKopf()
     End Sub
 
@@ -464,6 +464,9 @@ L0:
     End Sub
 
     Private Sub DGVVerfolgKopf_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DGVVerfolgKopf.SelectionChanged
+        ' The navigators move the head only after their Click handlers have run, so the items of the
+        ' head that is now current are loaded here.
+        HoleVerfolgID()
         Try
             If lAuftrag Then
                 ' Before a row is current, CurrentRow is Nothing. The exception is ignored and the
@@ -476,7 +479,7 @@ L0:
         End Try
     End Sub
 
-    Private Sub CmdStarteSuche_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStarteSuche.Click
+    Private Sub CmdStarteSuche_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
 

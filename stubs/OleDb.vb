@@ -95,6 +95,11 @@ Namespace Global.System.Data.OleDb
                 Return Sqlite.MissingSchemaAction
             End Get
             Set(ByVal value As MissingSchemaAction)
+                ' As with Jet, a join of several tables gets no primary key: its rows may repeat the
+                ' key of one of its tables.
+                If value = MissingSchemaAction.AddWithKey AndAlso Regex.IsMatch(Sqlite.SelectCommand.CommandText, "\sFROM\s+\w+\s*,", RegexOptions.IgnoreCase) Then
+                    value = MissingSchemaAction.Add
+                End If
                 Sqlite.MissingSchemaAction = value
             End Set
         End Property

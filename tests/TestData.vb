@@ -1,4 +1,5 @@
 Imports System.IO
+Imports InfoSystem
 Imports Mono.Data.Sqlite
 
 ''' <summary>
@@ -23,9 +24,16 @@ Friend Module TestData
     ''' <summary>A fresh database and the main window, which opens the customer window.</summary>
     Friend Function Starte() As FrmKundenverwaltung
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            f.Close()
             f.Dispose()
         Next
         NeueDatenbank()
+        ' The program's shared objects as a fresh start has them.
+        Kundenstamm = New CKunden
+        APartner = New CAnsprechpartner
+        KdInfo = New CKundeninfo
+        Verfolg = New CFaktura
+        Positionen = New CPositionsdaten
         Global.InfoSystem.My.MyProject.Forms.MDIStart.Show()
         Return CType(Global.InfoSystem.My.MyProject.Forms.MDIStart.MdiChildren(0), FrmKundenverwaltung)
     End Function
