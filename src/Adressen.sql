@@ -1,10 +1,14 @@
 -- Schema of Adressen.mdb: the tables and columns the program reads. Grids that format columns by
--- position rely on the column order given here (see ModSprache's caption tables).
+-- position rely on the column order given here (see ModSprache's caption tables). The customer
+-- fields that the search compares ignore case, as text does in Access.
 CREATE TABLE KUNDENSTAMM (
-  KundenNr TEXT, ANREDE TEXT, VORNAME TEXT, Firma TEXT, Zusatz_1 TEXT, Zusatz_2 TEXT,
-  Strasse TEXT, Plz TEXT, Ort TEXT, Land TEXT, LKUERZEL TEXT, Telefon TEXT, Telefax TEXT,
-  EMAIL TEXT, INTERNET TEXT, BRANCHE TEXT, ID INTEGER PRIMARY KEY, Verkaufsgebiet TEXT,
-  Vorlage_Kw TEXT, AUSBLENDEN BOOLEAN NOT NULL DEFAULT 0, KDID INTEGER
+  KundenNr TEXT COLLATE NOCASE, ANREDE TEXT COLLATE NOCASE, VORNAME TEXT COLLATE NOCASE,
+  Firma TEXT COLLATE NOCASE, Zusatz_1 TEXT COLLATE NOCASE, Zusatz_2 TEXT COLLATE NOCASE,
+  Strasse TEXT COLLATE NOCASE, Plz TEXT COLLATE NOCASE, Ort TEXT COLLATE NOCASE,
+  Land TEXT COLLATE NOCASE, LKUERZEL TEXT COLLATE NOCASE, Telefon TEXT COLLATE NOCASE,
+  Telefax TEXT COLLATE NOCASE, EMAIL TEXT COLLATE NOCASE, INTERNET TEXT COLLATE NOCASE,
+  BRANCHE TEXT COLLATE NOCASE, ID INTEGER PRIMARY KEY, Verkaufsgebiet TEXT COLLATE NOCASE,
+  Vorlage_Kw TEXT COLLATE NOCASE, AUSBLENDEN BOOLEAN NOT NULL DEFAULT 0, KDID INTEGER
 );
 
 CREATE TABLE KUNDENFILTER (

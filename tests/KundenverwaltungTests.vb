@@ -84,8 +84,8 @@ Public Class KundenverwaltungTests
         Assert.Equal({"Beta Chemie", "Delta O'Neil", "Epsilon Bau", "Gamma Foods"}, Suche(kv, rb, "Firma", "<>", "Alpha Maschinenbau"))
         Assert.Equal({"Alpha Maschinenbau"}, Suche(kv, rb, "Firma", "<", "B"))
         Assert.Equal({"Epsilon Bau", "Gamma Foods"}, Suche(kv, rb, "Firma", ">", "E"))
-        Assert.Equal({"Delta O'Neil"}, Suche(kv, rb, "Firma", "==", "Delta O'Neil"))
-        Assert.EndsWith("AND Firma = 'Delta O''Neil' ORDER BY FIRMA", Kundenstamm.cKundenSql)
+        Assert.Equal({"Delta O'Neil"}, Suche(kv, rb, "Firma", "==", "delta o'neil"))
+        Assert.EndsWith("AND Firma = 'delta o''neil' ORDER BY FIRMA", Kundenstamm.cKundenSql)
     End Sub
 
     <Fact>
