@@ -37,15 +37,14 @@ Public Class AuftraegeTests
         Assert.False(Sichtbar(fa.DGVVerfolgKopf, "AnfNr") OrElse Sichtbar(fa.DGVVerfolgKopf, "ANGWERT"))
         ' 120 US$ + 195.583 DM
         Assert.Equal(Format(200, "#,##0.00"), fa.LblGesamtWert.Text)
+        ' Orders read their items from POSAUFTRAG.
+        Assert.Equal({"Ventil V20", "Dichtung D5"}, Spalte(fa.DGVPositionsdaten, "Bezeichnung"))
 
         kv.CmdVerfolgKopf.PerformClick()
         Assert.Same(fa, frmAuftrag)
         Assert.Equal(2, Global.InfoSystem.My.MyProject.Forms.MDIStart.MdiChildren.Length)
 
-        Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(Ordner, "Adressen.mdb"))
-            conn.Open()
-            Call New Mono.Data.Sqlite.SqliteCommand("INSERT INTO VERFOLGKOPF (VERFOLGID,KDID,AUFAM,AUFNR,AUFWERT,WAEHRUNGSNAME) VALUES (18,2,'2026-01-01','AUF-18',50,'EURO')", conn).ExecuteNonQuery()
-        End Using
+        Ausfuehren("INSERT INTO VERFOLGKOPF (VERFOLGID,KDID,AUFAM,AUFNR,AUFWERT,WAEHRUNGSNAME) VALUES (18,2,'2026-01-01','AUF-18',50,'EURO')")
         fa.CmdStarteSuche.PerformClick()
         Assert.Equal({"AUF-18", "AUF-12", "AUF-11"}, Spalte(fa.DGVVerfolgKopf, "AUFNR"))
         fa.CmdEnde.PerformClick()
@@ -85,14 +84,6 @@ Public Class AuftraegeTests
         Assert.Equal({"Pumpe P200"}, Spalte(fa.DGVPositionsdaten, "Bezeichnung"))
         fa.CmdEnde.PerformClick()
         Assert.False(Verfolg.FrmAufKopfAktiv)
-    End Sub
-
-    <Fact>
-    Public Sub Positionen_AuftraegeLesenPosAuftrag()
-        Dim kv As FrmKundenverwaltung = Starte()
-        kv.CmdVerfolgKopf.PerformClick()
-        Assert.Equal({"Ventil V20", "Dichtung D5"}, Spalte(frmAuftrag.DGVPositionsdaten, "Bezeichnung"))
-        frmAuftrag.CmdEnde.PerformClick()
     End Sub
 
     Private Shared Function Produktsuche(ByVal kv As FrmKundenverwaltung) As FrmProduktAuswertung

@@ -178,10 +178,7 @@ Public Class KundenverwaltungTests
         Dim ziel As String = Global.InfoSystem.My.MyProject.Application.Info.DirectoryPath & "\Adressen.mdb"
         Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Assert.True(CBool(GetType(FrmKundenverwaltung).GetMethod("FileExist", flags).Invoke(kv, {ziel})))
-        Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(Ordner, "Adressen.mdb"))
-            conn.Open()
-            Call New Mono.Data.Sqlite.SqliteCommand("UPDATE KUNDENSTAMM SET Firma='Importiert' WHERE ID=2", conn).ExecuteNonQuery()
-        End Using
+        Ausfuehren("UPDATE KUNDENSTAMM SET Firma='Importiert' WHERE ID=2")
         GetType(FrmKundenverwaltung).GetMethod("Initialisiere", flags).Invoke(kv, Nothing)
         Assert.Equal("Importiert", kv.TxtFirma.Text)
     End Sub

@@ -9,12 +9,15 @@ Imports Mono.Data.Sqlite
 Friend Module TestData
     Friend ReadOnly Ordner As String = Global.InfoSystem.My.MyProject.Application.Info.DirectoryPath
 
-    Friend Sub NeueDatenbank(Optional ByVal datei As String = "Adressen.mdb")
-        Dim pfad As String = Path.Combine(Ordner, datei)
-        File.Delete(pfad)
-        Using conn As New SqliteConnection("Data Source=" & pfad)
+    Friend Sub NeueDatenbank()
+        File.Delete(Path.Combine(Ordner, "Adressen.mdb"))
+        Ausfuehren(File.ReadAllText(Path.Combine(Ordner, "Adressen.sql")) & File.ReadAllText(Path.Combine(Ordner, "TestData.sql")))
+    End Sub
+
+    ''' <summary>Runs SQL on the program's database, as another user of the file would.</summary>
+    Friend Sub Ausfuehren(ByVal sql As String)
+        Using conn As New SqliteConnection("Data Source=" & Path.Combine(Ordner, "Adressen.mdb"))
             conn.Open()
-            Dim sql As String = File.ReadAllText(Path.Combine(Ordner, "Adressen.sql")) & File.ReadAllText(Path.Combine(Ordner, "TestData.sql"))
             Using cmd As New SqliteCommand(sql, conn)
                 cmd.ExecuteNonQuery()
             End Using
