@@ -130,9 +130,9 @@ Partial Public Class FrmKundenverwaltung
         ' The count comes from whichever result panel is visible. If neither panel is visible, the
         ' label keeps its old text.
         If PnlKdMitVorgaenge.Visible = True Then
-            LblAnzGefundenerDaten.Text = aDGVSucheKunden(83, nSprache) & ": " & DGVMitVorgaengen.RowCount
+            LblAnzGefundenerDaten.Text = aDGVSucheKunden(83, nSprache) & ": " & AnzahlDatenzeilen(DGVMitVorgaengen)
         ElseIf PnKdOhneVorganege.Visible = True Then
-            LblAnzGefundenerDaten.Text = aDGVSucheKunden(83, nSprache) & ": " & DGVKdOhneVorgaenge.RowCount
+            LblAnzGefundenerDaten.Text = aDGVSucheKunden(83, nSprache) & ": " & AnzahlDatenzeilen(DGVKdOhneVorgaenge)
         End If
 
     End Sub

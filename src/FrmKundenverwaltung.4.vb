@@ -50,6 +50,11 @@ Partial Public Class FrmKundenverwaltung
         PP = "iexplore.exe"
         p = System.Diagnostics.Process.Start(PP, TxtInternet.Text)
     End Sub
+    Private Function AnzahlDatenzeilen(ByVal dgv As DataGridView) As Integer
+        ' The empty line for a new row at the end is no customer.
+        If dgv.NewRowIndex >= 0 Then Return dgv.RowCount - 1
+        Return dgv.RowCount
+    End Function
     Private Sub ZeigeDatenSatzNr()
         Dim ges As Long = 0
         Try

@@ -242,7 +242,7 @@ Partial Public Class FrmKundenverwaltung
 
         DGVMitVorgaengen.Visible = True
         ' Shows the grid's row count at this moment; nothing is reloaded here.
-        LblAnzGefundenerDaten.Text = aDGVSucheKunden(83, nSprache) & ": " & DGVMitVorgaengen.RowCount
+        LblAnzGefundenerDaten.Text = aDGVSucheKunden(83, nSprache) & ": " & AnzahlDatenzeilen(DGVMitVorgaengen)
 
         cmdMoveFirst.Visible = True
         cmdMovePrvious.Visible = True
@@ -264,7 +264,7 @@ Partial Public Class FrmKundenverwaltung
         DGVKdOhneVorgaenge.Size = New Size(909, 427)
 
         DGVKdOhneVorgaenge.Visible = True
-        LblAnzGefundenerDaten.Text = aDGVSucheKunden(83, nSprache) & ": " & DGVKdOhneVorgaenge.RowCount
+        LblAnzGefundenerDaten.Text = aDGVSucheKunden(83, nSprache) & ": " & AnzahlDatenzeilen(DGVKdOhneVorgaenge)
         ' Record navigation follows bs_KdStamm, which this grid does not use, so it is hidden.
         cmdMoveFirst.Visible = False
         cmdMovePrvious.Visible = False

@@ -72,7 +72,20 @@ Public Class KundenverwaltungTests
         Dim rb As RadioButton = CType(kv.GetType().GetProperty(modus, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(kv), RadioButton)
         Dim treffer As String() = Suche(kv, rb)
         Assert.Equal(erwartet.Split("|"c), treffer)
-        Assert.Equal(aDGVSucheKunden(83, nSprache) & ": " & (treffer.Length + 1), kv.LblAnzGefundenerDaten.Text)
+        Assert.Equal(aDGVSucheKunden(83, nSprache) & ": " & treffer.Length, kv.LblAnzGefundenerDaten.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Trefferzahl_OhneLeerzeile_AuchBeimWechselDerSuchart()
+        Dim kv As FrmKundenverwaltung = Starte()
+        Dim anzahl As String = aDGVSucheKunden(83, nSprache) & ": "
+        Suche(kv, kv.RbAdrOheVorgang)
+        Assert.Empty(Suche(kv, kv.RbNurNachAdressenSuchen, "Firma", "=", "X"))
+        Assert.Equal(anzahl & "0", kv.LblAnzGefundenerDaten.Text)
+        kv.RbAdrOheVorgang.Checked = True
+        Assert.Equal(anzahl & "2", kv.LblAnzGefundenerDaten.Text)
+        kv.RbKdMitAng.Checked = True
+        Assert.Equal(anzahl & "0", kv.LblAnzGefundenerDaten.Text)
     End Sub
 
     <Fact>
