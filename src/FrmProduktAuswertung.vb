@@ -267,6 +267,8 @@ Public Class FrmProduktAuswertung
             ModStart.Kundenstamm.OeffneKundenDatenbank(ModStart.Kundenstamm.cKundenSql, ModStart.Kundenstamm.cKundenDataMember)
             ' Runs only if the customer load returned without an exception.
             Me.WindowState = FormWindowState.Minimized
+            ' The customer window's Activated handler shows this customer's counter, contacts and notes.
+            FrmKundenverwaltung.Activate()
 
         Catch ex As Exception
 

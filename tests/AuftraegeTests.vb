@@ -129,5 +129,9 @@ Public Class AuftraegeTests
         ps.CmdZeigeKunde.PerformClick()
         Assert.Equal("Gamma Foods", kv.TxtFirma.Text)
         Assert.Equal(FormWindowState.Minimized, ps.WindowState)
+        ' The customer window shows the called customer's counter, contacts and notes.
+        Assert.Equal("1 " & aDGVSucheKunden(67, nSprache) & " 1", kv.LblDatensatzNr.Text)
+        Assert.Equal({"Brown"}, Spalte(kv.DGVAnsprechpartner, "NAME"))
+        Assert.Empty(Spalte(kv.DGVKundeninfo, "Kategorie"))
     End Sub
 End Class
