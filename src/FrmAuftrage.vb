@@ -212,6 +212,8 @@ Public Class FrmAuftrage
 
     Private Sub CmdStarteSuche_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdStarteSuche.Click
         SteuerungVerfolgKopf()
+        ' As in the Load, this also sums the total of the list now shown.
+        DGVAuftragsFormatierung()
     End Sub
 
     Private Sub Initialisierung()

@@ -47,6 +47,7 @@ Public Class AuftraegeTests
         Ausfuehren("INSERT INTO VERFOLGKOPF (VERFOLGID,KDID,AUFAM,AUFNR,AUFWERT,WAEHRUNGSNAME) VALUES (18,2,'2026-01-01','AUF-18',50,'EURO')")
         fa.CmdStarteSuche.PerformClick()
         Assert.Equal({"AUF-18", "AUF-12", "AUF-11"}, Spalte(fa.DGVVerfolgKopf, "AUFNR"))
+        Assert.Equal(Format(250, "#,##0.00"), fa.LblGesamtWert.Text)
         fa.CmdEnde.PerformClick()
         Assert.False(Verfolg.FrmAufKopfAktiv)
     End Sub
