@@ -241,7 +241,7 @@ Partial Public Class FrmKundenverwaltung
         DGVMitVorgaengen.Size = New Size(909, 427)
 
         DGVMitVorgaengen.Visible = True
-        ' Shows the grid's row count at this moment; nothing is reloaded here.
+        ' Shows the number of customers in the grid at this moment; nothing is reloaded here.
         LblAnzGefundenerDaten.Text = aDGVSucheKunden(83, nSprache) & ": " & AnzahlDatenzeilen(DGVMitVorgaengen)
 
         cmdMoveFirst.Visible = True
