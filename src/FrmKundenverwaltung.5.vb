@@ -142,6 +142,10 @@ Partial Public Class FrmKundenverwaltung
             FrmProduktSuche.Show()
         Else
             FrmProduktSuche.WindowState = FormWindowState.Normal
+            ' Under Mono a minimised MDI child set to Normal keeps its minimised bounds until it
+            ' goes through Maximized; this also brings it to the front.
+            FrmProduktSuche.WindowState = FormWindowState.Maximized
+            FrmProduktSuche.WindowState = FormWindowState.Normal
         End If
     End Sub
 

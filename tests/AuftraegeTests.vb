@@ -134,5 +134,12 @@ Public Class AuftraegeTests
         Assert.Equal("1 " & aDGVSucheKunden(67, nSprache) & " 1", kv.LblDatensatzNr.Text)
         Assert.Equal({"Brown"}, Spalte(kv.DGVAnsprechpartner, "NAME"))
         Assert.Empty(Spalte(kv.DGVKundeninfo, "Kategorie"))
+        ' "Produktsuche" brings the minimised search back at its size, in front, with its rows.
+        kv.CmdProduktsuche.PerformClick()
+        Assert.Same(ps, FrmProduktSuche)
+        Assert.Equal(FormWindowState.Normal, ps.WindowState)
+        Assert.Equal({0, 0, 1000, 700}, {ps.Left, ps.Top, ps.Width, ps.Height})
+        Assert.Same(ps, Global.InfoSystem.My.MyProject.Forms.MDIStart.ActiveMdiChild)
+        Assert.Equal(4, ps.DGVPositionsdaten.RowCount)
     End Sub
 End Class
