@@ -108,6 +108,7 @@ Public Class CPositionsdaten
 
         Catch e As Exception
 
+            conn.Close()
             MsgBox(e.Message)
             OeffnePositionsDatenbank = Nothing
 
@@ -156,6 +157,7 @@ Public Class CPositionsdaten
 
 
         Catch e As Exception
+            conn.Close()
             LadeAuswahl = ""
             MsgBox(Err.Description)
         End Try
@@ -200,11 +202,10 @@ Public Class CPositionsdaten
 
         If txtMenge.Text <> "" Then
 
-            Menge = Convert.ToDouble(txtMenge.text)
-
             If txtEinzelPreis.Text <> "" Then
 
                 Try
+                    Menge = Convert.ToDouble(txtMenge.text)
                     EinzelPreis = Convert.ToDouble(txtEinzelPreis.text)
                     If txtRabatt.Text <> "" Then
 
@@ -646,11 +647,11 @@ Public Class CPositionsdaten
                     Select Case letzte_Position
                         Case Is <= 9
                             PosNr = "00" & Convert.ToString(letzte_Position)
-                        Case Is >= 10, Is <= 99
+                        Case 10 To 99
                             PosNr = "0" & Convert.ToString(letzte_Position)
-                        Case Is >= 100, Is <= 999
-                            PosNr = "0" & Convert.ToString(letzte_Position)
-                        Case Is >= 1000, Is <= 9999
+                        Case 100 To 999
+                            PosNr = Convert.ToString(letzte_Position)
+                        Case 1000 To 9999
                             MsgBox("Es dürfen nur 999 Positionszeilen eingegeben werden, Vorgang wird abgebrochen")
                             PosNr = "999"
                     End Select
@@ -746,11 +747,11 @@ Public Class CPositionsdaten
                 Select Case zeile_up
                     Case Is <= 9
                         cPos = "00" & Convert.ToString(zeile_up)
-                    Case Is >= 10, Is <= 99
+                    Case 10 To 99
                         cPos = "0" & Convert.ToString(zeile_up)
-                    Case Is >= 100, Is <= 999
-                        cPos = "0" & Convert.ToString(zeile_up)
-                    Case Is >= 1000, Is <= 9999
+                    Case 100 To 999
+                        cPos = Convert.ToString(zeile_up)
+                    Case 1000 To 9999
                         MsgBox("Es dürfen nur 999 Positionszeilen eingegeben werden, Vorgang wird abgebrochen")
                         cPos = "999"
                 End Select
@@ -844,7 +845,7 @@ Public Class CPositionsdaten
                             Select Case Convert.ToInt16(cZeilenArray(1))
                                 Case Is <= 9
                                     DGVPositionsdaten.Rows(zeile).Cells("PosNr").Value = cZeilenArray(0) & ".0" & zeile_Up
-                                Case Is >= 10, Is <= 99
+                                Case 10 To 99
                                     DGVPositionsdaten.Rows(zeile).Cells("PosNr").Value = cZeilenArray(0) & "." & zeile_Up
                                 Case Is >= 100
                                     MsgBox("Es dürfen nur 99 Unterpositionen benutzt werden, Vorgang wird abgebrochen")
@@ -1144,8 +1145,8 @@ Public Class CPositionsdaten
 
     ''' <summary>
     ''' Saves the internal position table. Edited values are committed first so GetChanges sees
-    ''' them; then a row built from the parameters is added and the adapter writes all pending
-    ''' changes. When nothing changed and lNeu is False, nothing is written.
+    ''' them; for a new position (lNeu) a row built from the parameters is added; then the adapter
+    ''' writes all pending changes. When nothing changed and lNeu is False, nothing is written.
     ''' </summary>
     Public Sub InternePosition_In_Datenbank_Sichern(ByVal lNeu As Boolean, _
                                             ByVal ds As System.Data.DataSet, _
@@ -1183,7 +1184,7 @@ Public Class CPositionsdaten
             Try
 
                 'Sichert die als Neu eingefügte Zeile erstmals in den BindindSource
-                Call SichereNeuZeileImDGV(ds, InternerBestCode, TatsMenge, ExternerBestCode, KdId, AnsId, KalkulationsID, ArtikelID, VerfolgId, StuecklistenID, PosId)
+                If lNeu Then Call SichereNeuZeileImDGV(ds, InternerBestCode, TatsMenge, ExternerBestCode, KdId, AnsId, KalkulationsID, ArtikelID, VerfolgId, StuecklistenID, PosId)
 
                 'Änderungen in Datenbank zurückschreiben
                 Dim OleDbUpdate As New OleDbCommandBuilder(ModStart.Positionen.da_InternePositionsdaten)
@@ -1271,10 +1272,9 @@ Public Class CPositionsdaten
         Dim ds As DataSet
 
         Try
-            ' The adapter gets its own connection from the connection string; Fill opens and
-            ' closes a closed connection by itself. The table name "Position_Intern" is what the
-            ' binding, the search and the save all look up.
-            da_InternePositionsdaten = New OleDbDataAdapter(Anweisung, ModStart.Positionen.ConnStr)
+            ' The adapter uses the shared connection, whose string holds the password part. The
+            ' table name "Position_Intern" is what the binding, the search and the save all look up.
+            da_InternePositionsdaten = New OleDbDataAdapter(Anweisung, ModStart.Positionen.conn)
 
             da_InternePositionsdaten.MissingSchemaAction = MissingSchemaAction.AddWithKey
 
@@ -1288,6 +1288,7 @@ Public Class CPositionsdaten
 
 
         Catch e As Exception
+            conn.Close()
             MsgBox(e.Message)
             OeffneInternePositionsDatenbank = Nothing
         End Try
@@ -1410,8 +1411,8 @@ Public Class CPositionsdaten
 
 
             For Each row In DGVPositionsdaten.SelectedRows
-                ' Row 0 can never be taken as the first index here, because 0 means not yet set.
-                If l_row = 0 Then
+                ' The first row in enumeration order gives the first index, row 0 included.
+                If row Is DGVPositionsdaten.SelectedRows(0) Then
                     l_row = row.Index
                 End If
 
@@ -1498,6 +1499,7 @@ Public Class CPositionsdaten
 
 
         Catch e As Exception
+            conn.Close()
             MsgBox(e.Message)
             OeffneDBZusatzdatenPositionen = Nothing
         End Try

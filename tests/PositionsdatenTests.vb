@@ -46,6 +46,14 @@ Public Class PositionsdatenTests
             Assert.Equal({0, 0, 0, 2, 3}, neu.OrderBy(Function(n) n))
             Assert.Equal(1, Positionen.ErsteMarkierteZeile)
             Assert.Equal(3, Positionen.LetzteMarkierteZeile)
+            ' Selected from the bottom up, row 0 comes first in SelectedRows.
+            g.ClearSelection()
+            For i As Integer = 2 To 0 Step -1
+                g.Rows(i).Selected = True
+            Next
+            Assert.True(Positionen.MakierteZeile(g, neu))
+            Assert.Equal(0, Positionen.ErsteMarkierteZeile)
+            Assert.Equal(2, Positionen.LetzteMarkierteZeile)
         End Using
     End Sub
 
@@ -63,6 +71,9 @@ Public Class PositionsdatenTests
             Positionen.BerechneGesamtPreis(menge, preis, rabatt, gesamt)
             Assert.Equal("37,5", gesamt.Text)
             preis.Text = "zwölf"
+            Positionen.BerechneGesamtPreis(menge, preis, rabatt, gesamt)
+            Assert.Equal("37,5", gesamt.Text)
+            menge.Text = ","
             Positionen.BerechneGesamtPreis(menge, preis, rabatt, gesamt)
             Assert.Equal("37,5", gesamt.Text)
         Finally
@@ -122,5 +133,13 @@ Public Class PositionsdatenTests
         Assert.Equal("0", zeile("ExternerBestCode"))
         Assert.Equal(13L, zeile("VerfolgId"))
         Assert.True(Positionen.SucheInternePosition("PosId=3"))
+
+        ' Saving an edited position writes the edit and adds no row.
+        Positionen.Initialisiere_InternenPositionsDaten("SELECT * FROM Position_Intern")
+        Positionen.ds.Tables("Position_Intern").Rows(0)("TatsMenge") = 9
+        Positionen.InternePosition_In_Datenbank_Sichern(False, Positionen.ds, "INT-1", "9", "0", "2", "0", "0", "7", "10", "0", "4")
+        Positionen.Initialisiere_InternenPositionsDaten("SELECT * FROM Position_Intern")
+        Assert.Equal(3, Positionen.ds.Tables("Position_Intern").Rows.Count)
+        Assert.Equal(9.0, Positionen.ds.Tables("Position_Intern").Rows(0)("TatsMenge"))
     End Sub
 End Class
