@@ -78,6 +78,7 @@ Public Class CAnsprechpartner
             ' A new view on every load; views taken earlier still point at the previous table.
             APartner.dv_Ansprechpartner = New DataView(APartner.dt_Ansprechpartner)
         Catch ex As Exception
+            APartner.conn.Close()
             Select Case Err.Number
                 Case 5
                     MsgBox(ex.Message & Meldung(0, nSprache))

@@ -265,6 +265,7 @@ Public Class CKunden
             bs_KdStamm.DataSource = dt_KdStamm
             Kundenstamm.dv_KdStamm = New DataView(Kundenstamm.dt_KdStamm)
         Catch ex As Exception
+            Kundenstamm.conn.Close()
             '                   Öffnen eines Providers fehlgeschlagen
             If Err.Number = 5 Then
                 MsgBox(ex.Message & Meldung(1, nSprache))
@@ -325,6 +326,7 @@ Public Class CKunden
             kundenFilterConn.Close()
 
         Catch ex As Exception
+            kundenFilterConn.Close()
             MsgBox(ex.Message)
         End Try
         Return bReturn
@@ -379,12 +381,13 @@ Public Class CKunden
                     If KeinKundenVorgang(KundenFilterReader.Item("ID").ToString, lAuftrag) Then
                         LstBox.Rows.Add()
                         ' nRow counts the rows added in this call; the grid was emptied above.
-                        LstBox.Rows(nRow).Cells("Firma").Value = RTrim(KundenFilterReader.Item("FIRMA"))
-                        LstBox.Rows(nRow).Cells("Zusatz_1").Value = RTrim(KundenFilterReader.Item("Zusatz_1"))
-                        LstBox.Rows(nRow).Cells("Strasse").Value = RTrim(KundenFilterReader.Item("Strasse"))
-                        LstBox.Rows(nRow).Cells("Plz").Value = RTrim(KundenFilterReader.Item("PLZ"))
-                        LstBox.Rows(nRow).Cells("ORT").Value = RTrim(KundenFilterReader.Item("ORT"))
-                        LstBox.Rows(nRow).Cells("LAND").Value = RTrim(KundenFilterReader.Item("LAND"))
+                        ' ToString gives "" for a null field.
+                        LstBox.Rows(nRow).Cells("Firma").Value = RTrim(KundenFilterReader.Item("FIRMA").ToString)
+                        LstBox.Rows(nRow).Cells("Zusatz_1").Value = RTrim(KundenFilterReader.Item("Zusatz_1").ToString)
+                        LstBox.Rows(nRow).Cells("Strasse").Value = RTrim(KundenFilterReader.Item("Strasse").ToString)
+                        LstBox.Rows(nRow).Cells("Plz").Value = RTrim(KundenFilterReader.Item("PLZ").ToString)
+                        LstBox.Rows(nRow).Cells("ORT").Value = RTrim(KundenFilterReader.Item("ORT").ToString)
+                        LstBox.Rows(nRow).Cells("LAND").Value = RTrim(KundenFilterReader.Item("LAND").ToString)
                         ' ID is stored as trimmed text. It is not kept as a number.
                         LstBox.Rows(nRow).Cells("ID").Value = RTrim(KundenFilterReader.Item("ID"))
                         nRow = nRow + 1
@@ -396,6 +399,7 @@ Public Class CKunden
             bReturn = True
             KundenFilterConn.Close()
         Catch ex As Exception
+            KundenFilterConn.Close()
             MsgBox(ex.Message)
         End Try
         Return bReturn
@@ -415,7 +419,7 @@ Public Class CKunden
             bReturn = True
             SucheVorgangConn.ConnectionString = Verfolg.ConnStr & "JET OLEDB:Database Password=DB_PASSWORD"
             SucheVorgangCmd.Connection = SucheVorgangConn
-            SucheVorgangCmd.CommandText = "SELECT KDID,AUFNR,ANGNR FROM VERFOLGKOPF WHERE KDID=" & Convert.ToInt16(cKundenId)
+            SucheVorgangCmd.CommandText = "SELECT KDID,AUFNR,ANGNR FROM VERFOLGKOPF WHERE KDID=" & Convert.ToInt32(cKundenId)
             SucheVorgangConn.Open()
 
             Dim SucheVorgangReader As OleDb.OleDbDataReader = SucheVorgangCmd.ExecuteReader()
@@ -427,10 +431,9 @@ Public Class CKunden
             End While
             SucheVorgangConn.Close()
         Catch ex As Exception
-            ' Any failure counts as no tracked order, so the customer is listed. This covers an ID
-            ' that Convert.ToInt16 cannot convert, such as text, an empty value, or a number above
-            ' 32767.
-            bReturn = True
+            ' A failure does not count as no tracked order: it goes to the caller, which shows it.
+            SucheVorgangConn.Close()
+            Throw
         End Try
         Return bReturn
     End Function

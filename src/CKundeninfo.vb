@@ -95,6 +95,7 @@ Public Class CKundeninfo
             KdInfo.bs_KdInfo.DataSource = KdInfo.dt_KdInfo
             KdInfo.dv_KdInfo = New DataView(KdInfo.dt_KdInfo)
         Catch ex As Exception
+            KdInfo.conn.Close()
             Select Case Err.Number
                 ' Appends message 0 in language nSprache, then ends the program.
                 Case 5

@@ -329,9 +329,9 @@ Partial Public Class FrmKundenverwaltung
                                     CmbSuKunde1, CmbHiddenSuKunde2, CmbSuKunde2)
 
         Catch ex As Exception
-            ' If loading fails, the panel layout, operator lists and logic list below are never
-            ' set up.
-            Exit Sub
+            ' A failed load is shown; the panel layout, operator lists and logic list below are
+            ' still set up.
+            MsgBox(ex.Message)
         End Try
 
         PnKdOhneVorganege.Visible = False

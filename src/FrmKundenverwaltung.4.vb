@@ -26,8 +26,8 @@ Partial Public Class FrmKundenverwaltung
         TxtKontaktWoche.DataBindings.Clear()
     End Sub
     Private Sub CmdNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdNew.Click
-        ' First click adds a row and locks the search tab. A second click only resets the flag and
-        ' colour: the added row stays in the binding source and TSucheKunden stays disabled.
+        ' First click adds a row and locks the search tab. A second click cancels the added row
+        ' and unlocks the search tab.
         If Kundenstamm.lNeuerKunde = False Then
             CmdNew.BackColor = Color.LightGreen
             Kundenstamm.lNeuerKunde = True
@@ -36,6 +36,8 @@ Partial Public Class FrmKundenverwaltung
         Else
             CmdNew.BackColor = Color.Gray
             Kundenstamm.lNeuerKunde = False
+            Kundenstamm.bs_KdStamm.CancelEdit()
+            TSucheKunden.Enabled = True
         End If
     End Sub
     Private Sub CmdEnde_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdEnde.Click
@@ -319,6 +321,7 @@ Partial Public Class FrmKundenverwaltung
         TxtAnsEMail.Text = ""
         TxtAnsTelefon.Text = ""
         TxtAnsTelefax.Text = ""
+        TxtAnsBemerkung.Text = ""
     End Sub
     Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         lNeuAnsprechpartner = True
@@ -489,12 +492,13 @@ Partial Public Class FrmKundenverwaltung
                 MessageBox.Show(Protokoll, "Speichern war erfolgreich!", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                 'Änderungen übernehmen:
-                dtAenderungen.AcceptChanges()
+                Kundenstamm.dt_KdStamm.AcceptChanges()
                 'Verbindung schliessen:
                 conn.Close()
 
             Catch ex As Exception
-
+                conn.Close()
+                MsgBox(ex.Message & ", Vorgang wurde abgebrochen")
             End Try
         End If
     End Sub

@@ -6,7 +6,9 @@ Partial Public Class FrmKundenverwaltung
 
     Private Sub DGVSucheKunden_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVMitVorgaengen.CellClick
         ' Keeps the binding source position, and so the record counter, in step with the clicked
-        ' grid row. This relies on the grid listing rows in the same order as bs_KdStamm.
+        ' grid row. This relies on the grid listing rows in the same order as bs_KdStamm. A header
+        ' click on an empty grid has no current row.
+        If DGVMitVorgaengen.CurrentRow Is Nothing Then Exit Sub
         Kundenstamm.bs_KdStamm.Position = DGVMitVorgaengen.CurrentRow.Index
         ZeigeDatenSatzNr()
     End Sub
@@ -35,6 +37,8 @@ Partial Public Class FrmKundenverwaltung
     ''' </summary>
     Private Sub HoleKundenId()
         Dim RowCt As Integer = 0
+        ' An empty list, or its blank line for a new row, holds no customer to fetch.
+        If DGVKdOhneVorgaenge.Visible AndAlso (DGVKdOhneVorgaenge.CurrentRow Is Nothing OrElse DGVKdOhneVorgaenge.CurrentRow.IsNewRow) Then Exit Sub
         ' Bindings are cleared before the table is reopened and rebound afterwards; keep this
         ' order.
         LoescheBinding()
@@ -80,9 +84,9 @@ Partial Public Class FrmKundenverwaltung
             frmAuftrag = Nothing
             frmAuftrag = New FrmAuftrage
             frmAuftrag.MdiParent = MDIStart
-            ' Convert.ToInt32 throws if TxtKDID is empty or not numeric. The query lists orders
+            ' Val gives 0 when no customer is shown, so the list is empty. The query lists orders
             ' only (AUFNR set), descending by AUFAM.
-            cSqlVerfolgKopf = "SELECT * FROM VERFOLGKOPF WHERE KDID=" & Convert.ToInt32(TxtKDID.Text)
+            cSqlVerfolgKopf = "SELECT * FROM VERFOLGKOPF WHERE KDID=" & Val(TxtKDID.Text)
             cSqlVerfolgKopf = cSqlVerfolgKopf & " AND NOT ISNULL(AUFNR)"
             cSqlVerfolgKopf = cSqlVerfolgKopf & " ORDER BY AUFAM DESC"
             frmAuftrag.Show()
@@ -101,7 +105,7 @@ Partial Public Class FrmKundenverwaltung
         frmAuftrag = Nothing
         frmAuftrag = New FrmAuftrage
         frmAuftrag.MdiParent = MDIStart
-        cSqlVerfolgKopf = "SELECT * FROM VERFOLGKOPF WHERE KDID=" & Convert.ToInt32(TxtKDID.Text)
+        cSqlVerfolgKopf = "SELECT * FROM VERFOLGKOPF WHERE KDID=" & Val(TxtKDID.Text)
         cSqlVerfolgKopf = cSqlVerfolgKopf & " AND NOT ISNULL(ANGNR)"
         cSqlVerfolgKopf = cSqlVerfolgKopf & " ORDER BY ANGAM DESC"
         frmAuftrag.Show()

@@ -2284,7 +2284,7 @@ Partial Class FrmKundenverwaltung
         'OFDlg_MDB
         '
         Me.OFDlg_MDB.FileName = "Adressen.Mdb"
-        Me.OFDlg_MDB.Filter = "*.Mdb|"
+        Me.OFDlg_MDB.Filter = "*.Mdb|*.mdb;*.Mdb;*.MDB"
         '
         'FrmKundenverwaltung
         '

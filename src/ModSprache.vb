@@ -194,7 +194,7 @@ Module ModSprache
         '41-
         zahl = zahl + 1
         aDGVSucheKunden(zahl, 0) = "Liefersperre"
-        aDGVSucheKunden(zahl, 1) = "Ext. Customer no."
+        aDGVSucheKunden(zahl, 1) = "Delivery block"
         '42-
         zahl = zahl + 1
         aDGVSucheKunden(zahl, 0) = "Letzter Messebesuch"

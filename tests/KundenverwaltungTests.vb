@@ -132,6 +132,43 @@ Public Class KundenverwaltungTests
     End Sub
 
     <Fact>
+    Public Sub AdressenOhneVorgaenge_LeereFelderUndKundennummerUeber32767()
+        Dim kv As FrmKundenverwaltung = Starte("INSERT INTO KUNDENSTAMM (ID,Firma,Zusatz_1,AUSBLENDEN) VALUES (8,'Eta Leer',NULL,0),(40000,'Omega Tools','',0);" &
+                                               "INSERT INTO VERFOLGKOPF (VERFOLGID,KDID,ANGNR) VALUES (40,40000,'ANG-40')")
+        Assert.Equal(0, Meldungen(Sub() Assert.Equal({"Delta O'Neil", "Epsilon Bau", "Eta Leer"}, Suche(kv, kv.RbAdrOheVorgang))))
+        Assert.Equal("", kv.DGVKdOhneVorgaenge.Rows(2).Cells("Zusatz_1").Value)
+    End Sub
+
+    <Fact>
+    Public Sub LeereTrefferliste_KopfklickDoppelklickUndZurueck()
+        Dim kv As FrmKundenverwaltung = Starte()
+        Assert.Empty(Suche(kv, kv.RbAdrOheVorgang, "Firma", "=", "X"))
+        kv.CmdZurueckKundenStamm.PerformClick()
+        kv.TabConKundenstamm.SelectedTab = kv.TSucheKunden
+        Zelle(kv.DGVKdOhneVorgaenge, 0, "OnCellDoubleClick")
+        Assert.Equal(5, Kundenstamm.bs_KdStamm.Count)
+        Assert.Empty(Suche(kv, kv.RbNurNachAdressenSuchen, "Firma", "=", "X"))
+        ' The CellClick that a column header click raises on .NET.
+        GetType(FrmKundenverwaltung).GetMethod("DGVSucheKunden_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(kv, {kv.DGVMitVorgaengen, New DataGridViewCellEventArgs(0, -1)})
+    End Sub
+
+    <Fact>
+    Public Sub OhneKunden_AuftraegeUndAngeboteZeigenLeereListen()
+        Dim kv As FrmKundenverwaltung = Nothing
+        ' Without a customer the contacts and notes show their message; it is closed here.
+        Meldungen(Sub() kv = Starte("DELETE FROM KUNDENSTAMM"))
+        Assert.Equal("", kv.TxtKDID.Text)
+        Meldungen(Sub()
+                      For Each knopf As Button In {kv.CmdVerfolgKopf, kv.Button2}
+                          knopf.PerformClick()
+                          Assert.Contains("WHERE KDID=0 AND", cSqlVerfolgKopf)
+                          Assert.Empty(Zeilen(frmAuftrag.DGVVerfolgKopf, "VERFOLGID"))
+                          frmAuftrag.CmdEnde.PerformClick()
+                      Next
+                  End Sub)
+    End Sub
+
+    <Fact>
     Public Sub KontakteUndNotizen_FelderZeigenDenKunden()
         Dim kv As FrmKundenverwaltung = Starte()
         kv.BNAnsprechpartner.MoveNextItem.PerformClick()

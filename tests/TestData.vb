@@ -24,13 +24,14 @@ Friend Module TestData
         End Using
     End Sub
 
-    ''' <summary>A fresh database and the main window, which opens the customer window.</summary>
-    Friend Function Starte() As FrmKundenverwaltung
+    ''' <summary>A fresh database, plus the rows of sql, and the main window, which opens the customer window.</summary>
+    Friend Function Starte(Optional ByVal sql As String = Nothing) As FrmKundenverwaltung
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
             f.Close()
             f.Dispose()
         Next
         NeueDatenbank()
+        If sql IsNot Nothing Then Ausfuehren(sql)
         ' The program's shared objects as a fresh start has them.
         Kundenstamm = New CKunden
         APartner = New CAnsprechpartner
@@ -39,5 +40,19 @@ Friend Module TestData
         Positionen = New CPositionsdaten
         Global.InfoSystem.My.MyProject.Forms.MDIStart.Show()
         Return CType(Global.InfoSystem.My.MyProject.Forms.MDIStart.MdiChildren(0), FrmKundenverwaltung)
+    End Function
+
+    ''' <summary>Runs a step and returns how many message boxes it showed; each is closed, so the test goes on.</summary>
+    Friend Function Meldungen(ByVal schritt As Action) As Integer
+        Using uhr As New Timer With {.Interval = 100}
+            AddHandler uhr.Tick, Sub()
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToArray()
+                                         Meldungen += 1
+                                         f.Close()
+                                     Next
+                                 End Sub
+            uhr.Start()
+            schritt()
+        End Using
     End Function
 End Module
