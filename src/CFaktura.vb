@@ -202,6 +202,7 @@ Public Class CFaktura
 
         Catch ex As Exception
 
+            Verfolg.conn.Close()
             ' Err.Number is set from the caught exception.
             Select Case Err.Number
 
@@ -227,7 +228,7 @@ Public Class CFaktura
 
     ''' <summary>
     ''' Fills Cmb with group names and CmbHidden with the WG codes at the same indexes. Returns
-    ''' CmbHidden, or Nothing if anything failed, since errors are swallowed silently.
+    ''' CmbHidden, or Nothing if anything failed, after showing the error.
     ''' </summary>
     Public Shared Function LadeWarenruppen(ByVal cSql As String, ByVal cMember As String, _
                                            ByVal CmbHidden As Object, ByRef Cmb As Object) As Object
@@ -282,8 +283,8 @@ Public Class CFaktura
 
 
         Catch ex As Exception
-
-
+            conn.Close()
+            MsgBox(ex.Message)
         End Try
 
         Return BackVal
@@ -378,6 +379,7 @@ Public Class CFaktura
 
         Catch ex As Exception
 
+            Verfolg.ProdSucheConn.Close()
             Select Case Err.Number
 
                 ' As in OeffneAuftragsDatenbank, error 5 ends the program and all other errors

@@ -97,7 +97,7 @@ Public Class FrmAuftrage
                 .Columns("Ans_Ansprechpartner").HeaderText = aAnsprechpartner(2, nSprache)
                 .Columns("Ans_Abteilung").Width = 250
                 .Columns("Ans_Abteilung").Visible = True
-                .Columns("Ans_Abteilung").HeaderText = aAnsprechpartner(2, nSprache)
+                .Columns("Ans_Abteilung").HeaderText = aAnsprechpartner(3, nSprache)
                 .Columns(10).Visible = True
             End If
             Me.TabFaktura.Text = aVerfolg(131, nSprache)
@@ -134,10 +134,10 @@ Public Class FrmAuftrage
         Try
             With Me.DGVVerfolgKopf
                 For lRow = 0 To .RowCount - 1
-                    ' Rows whose amount is zero or whose currency name is null add nothing. The
+                    ' Rows whose amount is null or zero or whose currency name is null add nothing. The
                     ' currency name is right-trimmed before matching so that values padded with
                     ' trailing spaces still match.
-                    If Me.DGVVerfolgKopf.Rows(lRow).Cells(cFeld).Value <> 0 AndAlso Not IsDBNull(Me.DGVVerfolgKopf.Rows(lRow).Cells("Waehrungsname").Value) Then
+                    If Not IsDBNull(Me.DGVVerfolgKopf.Rows(lRow).Cells(cFeld).Value) AndAlso Me.DGVVerfolgKopf.Rows(lRow).Cells(cFeld).Value <> 0 AndAlso Not IsDBNull(Me.DGVVerfolgKopf.Rows(lRow).Cells("Waehrungsname").Value) Then
                         Select Case RTrim(Me.DGVVerfolgKopf.Rows(lRow).Cells("Waehrungsname").Value)
                             ' Each amount is divided by its currency's rate to the euro, for
                             ' example 195.583 DM / 1.95583 = 100 and 120 US$ / 1.2 = 100. A
@@ -342,8 +342,8 @@ L0:
             .Columns("GPreis").DefaultCellStyle.Format = "#,##0.00"
             .Columns("GPreis").HeaderText = aVerfolg(126, nSprache)
 
-            ' Every column from index 7 onward is hidden, and this also covers the key columns.
-            For nIndex = 7 To .ColumnCount - 1
+            ' Every column after the eight formatted ones is hidden, and this also covers the keys.
+            For nIndex = 8 To .ColumnCount - 1
                 .Columns(nIndex).Visible = False
             Next
 

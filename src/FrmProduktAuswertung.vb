@@ -114,14 +114,12 @@ Public Class FrmProduktAuswertung
 
         If RBKundenspezifisch.Checked = True Then
             If RBSucheInAngeboten.Checked = True Then
-                ' Convert.ToInt16 throws an OverflowException for a customer ID outside -32768 to
-                ' 32767, and the search then stops before any query is run.
-                cWhere = " WHERE VerfolgKopf.KDID=" & Convert.ToInt16(ModStart.Kundenstamm.KundenID)
+                cWhere = " WHERE VerfolgKopf.KDID=" & Convert.ToInt32(ModStart.Kundenstamm.KundenID)
                 cWhere = cWhere & " AND POSANGEBOT.VerfolgId=VerfolgKopf.VerfolgId"
                 ' Only for the current customer: heads without a quote number are left out.
                 cWhere = cWhere & " AND NOT ISNULL(ANGNR)"
             ElseIf RBSucheInAuftraegen.Checked = True Then
-                cWhere = " WHERE VerfolgKopf.KDID=" & Convert.ToInt16(ModStart.Kundenstamm.KundenID)
+                cWhere = " WHERE VerfolgKopf.KDID=" & Convert.ToInt32(ModStart.Kundenstamm.KundenID)
                 cWhere = cWhere & " AND POSAUFTRAG.VerfolgId=VerfolgKopf.VerfolgId"
                 ' Only for the current customer: heads without an order number are left out.
                 cWhere = cWhere & " AND NOT ISNULL(AUFNR)"
@@ -257,8 +255,7 @@ Public Class FrmProduktAuswertung
             Dim i As Integer = 0
             Dim iKundenID As Integer = 0
 
-            ' With no current row, CurrentRow is Nothing, the exception is swallowed, and the
-            ' click does nothing.
+            ' With no current row, CurrentRow is Nothing and the exception is shown below.
             i = DGVPositionsdaten.CurrentRow.Index
             iKundenID = CInt(DGVPositionsdaten.Rows(i).Cells("VerfolgKopf.KDID").Value)
             ' iKundenID is an Integer, so only a number reaches the SQL.
@@ -271,7 +268,7 @@ Public Class FrmProduktAuswertung
             FrmKundenverwaltung.Activate()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub

@@ -56,7 +56,7 @@ Public Class AuftraegeTests
     Public Sub Gesamtsumme_JedeWaehrungInEuro_UnbekannteUndLeereZaehlenNicht()
         Dim kv As FrmKundenverwaltung = Starte()
         kv.cmdMoveNext.PerformClick()
-        ' Beta: 941.8 DKK, 500 CHF (unknown), an offer without amount (oldest).
+        ' Beta: 941.8 DKK, 500 CHF (unknown), an offer without amount (newest, so listed first).
         Assert.Equal(Format(100, "#,##0.00"), Angebote(kv).LblGesamtWert.Text)
         kv.cmdMoveNext.PerformClick()
         ' Gamma: 240 CAD
@@ -77,6 +77,9 @@ Public Class AuftraegeTests
         Assert.Equal("2 von 2", fa.LblDatensatz.Text)
         Assert.Equal("Ventil V20", fa.TxtArtikelbezeichnung.Text)
         Assert.Equal("V-20", fa.TxtArtikelnummer.Text)
+        ' The eight formatted columns show; the rest, the keys among them, are hidden.
+        Assert.True(Sichtbar(fa.DGVPositionsdaten, "GPreis") AndAlso Sichtbar(fa.DGVPositionsdaten, "Einheit"))
+        Assert.False(Sichtbar(fa.DGVPositionsdaten, "Artikelzusatztext") OrElse Sichtbar(fa.DGVPositionsdaten, "PosID"))
         fa.BtnMoveFirst.PerformClick()
         Assert.Equal("Pumpe P100", fa.TxtArtikelbezeichnung.Text)
         fa.CmdZurueck.PerformClick()
@@ -119,6 +122,17 @@ Public Class AuftraegeTests
         Assert.Equal({"AUF-12 Ventil V20", "AUF-12 Dichtung D5"}, Suche(ps, ps.RBKundenspezifisch, ps.RBSucheInAuftraegen, "2025", ""))
         Assert.Equal({"ANG-13 Dichtung D5"}, Suche(ps, ps.RBAlleKunden, ps.RBSucheInAngeboten, "", "O'K"))
         Assert.Equal({"AUF-14 Pumpe P100"}, Suche(ps, ps.RBAlleKunden, ps.RBSucheInAuftraegen, "2025", "PU"))
+    End Sub
+
+    <Fact>
+    Public Sub Produktsuche_KundennummerUeber32767()
+        Dim kv As FrmKundenverwaltung = Starte("INSERT INTO KUNDENSTAMM (ID,Firma,AUSBLENDEN) VALUES (40000,'Omega Tools',0);" &
+            "INSERT INTO VERFOLGKOPF (VERFOLGID,KDID,ANGAM,ANGNR) VALUES (40,40000,'2025-01-01','ANG-40');" &
+            "INSERT INTO POSANGEBOT (PosID,VerfolgId,KDID,Pos,Bezeichnung,GeaendertAm) VALUES (40,40,40000,'001','Zange','2025-01-01')")
+        kv.cmdMoveLast.PerformClick()
+        Assert.Equal("Omega Tools", kv.TxtFirma.Text)
+        Dim ps As FrmProduktAuswertung = Produktsuche(kv)
+        Assert.Equal({"ANG-40 Zange"}, Suche(ps, ps.RBKundenspezifisch, ps.RBSucheInAngeboten, "", ""))
     End Sub
 
     <Fact>

@@ -16,7 +16,7 @@ INSERT INTO KUNDENINFO (Kategorie,Erstellt_Am,Erstellt_Von,Info_Text,KDID) VALUE
  ('Besuch','2024-03-01 00:00:00','HM','Interesse an Pumpen.',2),
  ('Anruf','2024-04-01 00:00:00','HM','Rückruf vereinbart.',2),
  ('Messe','2023-09-12 00:00:00','EA','Kontakt auf der Messe.',3);
--- Heads: 10 offer, 11 offer and order, 12 order (customer 2); 13, 16 (unknown currency), 17 (no amount) offers (3);
+-- Heads: 10 offer, 11 offer and order, 12 order (customer 2); 13, 16 (unknown currency), 17 (no amount, newest) offers (3);
 -- 14 offer and order (4); 15 offer (hidden 1).
 INSERT INTO VERFOLGKOPF (VERFOLGID,KDID,AnfAm,AnfNr,ANGAM,ANGNR,ANGWERT,AUFAM,AUFNR,AUFWERT,WAEHRUNGSNAME,Adr_Name,Adr_Strasse,Adr_Ortszeile,LAdrName,AufAdrName) VALUES
  (10,2,'2024-01-05 00:00:00','ANF-10','2024-01-10 00:00:00','ANG-10',1000,NULL,NULL,NULL,'EURO','Alpha','Hauptstr. 1','10115 Berlin',NULL,NULL),
@@ -26,7 +26,7 @@ INSERT INTO VERFOLGKOPF (VERFOLGID,KDID,AnfAm,AnfNr,ANGAM,ANGNR,ANGWERT,AUFAM,AU
  (14,4,NULL,NULL,'2025-02-10 00:00:00','ANG-14',240,'2025-03-01 00:00:00','AUF-14',240,'CAD','Gamma','High St 7','London','Gamma Depot','Gamma'),
  (15,1,NULL,NULL,'2025-02-10 00:00:00','ANG-15',50,NULL,NULL,NULL,'EURO','Aaron',NULL,NULL,NULL,NULL),
  (16,3,NULL,NULL,'2024-06-01 00:00:00','ANG-16',500,NULL,NULL,NULL,'CHF','Beta',NULL,NULL,NULL,NULL),
- (17,3,NULL,NULL,'2023-01-01 00:00:00','ANG-17',NULL,NULL,NULL,NULL,'EURO','Beta',NULL,NULL,NULL,NULL);
+ (17,3,NULL,NULL,'2025-01-01 00:00:00','ANG-17',NULL,NULL,NULL,NULL,'EURO','Beta',NULL,NULL,NULL,NULL);
 INSERT INTO POSANGEBOT (PosID,VerfolgId,KDID,Pos,Bezeichnung,Artikelnummer,Menge,EPreis,Rabatt,GPreis,Einheit,Warengruppe,GeaendertAm) VALUES
  (1,10,2,'001','Pumpe P100','P-100',2,300,0,600,'Stk','PU','2024-01-10 00:00:00'),
  (2,10,2,'002','Ventil V20','V-20',4,100,0,400,'Stk','VE','2024-01-10 00:00:00'),
