@@ -323,6 +323,7 @@ Public Class CKunden
             ' True is returned only when all rows were read. On an error the lists may be cleared
             ' or only partly filled, and False is returned.
             bReturn = True
+            kundenFilterReader.Close()
             kundenFilterConn.Close()
 
         Catch ex As Exception
