@@ -64,7 +64,7 @@ Partial Class FrmAuftrage
         Me.LblDatensatz = New System.Windows.Forms.Label
         Me.BtnMoveLast = New System.Windows.Forms.Button
         Me.BtnMoveNext = New System.Windows.Forms.Button
-        Me.BtnMovePrvious = New System.Windows.Forms.Button
+        Me.BtnMovePrevious = New System.Windows.Forms.Button
         Me.BtnMoveFirst = New System.Windows.Forms.Button
         Me.CmdSichern = New System.Windows.Forms.Button
         Me.CmdNew = New System.Windows.Forms.Button
@@ -495,7 +495,7 @@ Partial Class FrmAuftrage
         Me.Panel2.Controls.Add(Me.LblDatensatz)
         Me.Panel2.Controls.Add(Me.BtnMoveLast)
         Me.Panel2.Controls.Add(Me.BtnMoveNext)
-        Me.Panel2.Controls.Add(Me.BtnMovePrvious)
+        Me.Panel2.Controls.Add(Me.BtnMovePrevious)
         Me.Panel2.Controls.Add(Me.BtnMoveFirst)
         Me.Panel2.Controls.Add(Me.CmdSichern)
         Me.Panel2.Controls.Add(Me.CmdNew)
@@ -540,16 +540,16 @@ Partial Class FrmAuftrage
         Me.BtnMoveNext.Text = ">"
         Me.BtnMoveNext.UseVisualStyleBackColor = False
         '
-        'BtnMovePrvious
+        'BtnMovePrevious
         '
-        Me.BtnMovePrvious.BackColor = System.Drawing.SystemColors.Control
-        Me.BtnMovePrvious.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BtnMovePrvious.Location = New System.Drawing.Point(53, 12)
-        Me.BtnMovePrvious.Name = "BtnMovePrvious"
-        Me.BtnMovePrvious.Size = New System.Drawing.Size(42, 29)
-        Me.BtnMovePrvious.TabIndex = 15
-        Me.BtnMovePrvious.Text = "<"
-        Me.BtnMovePrvious.UseVisualStyleBackColor = False
+        Me.BtnMovePrevious.BackColor = System.Drawing.SystemColors.Control
+        Me.BtnMovePrevious.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnMovePrevious.Location = New System.Drawing.Point(53, 12)
+        Me.BtnMovePrevious.Name = "BtnMovePrevious"
+        Me.BtnMovePrevious.Size = New System.Drawing.Size(42, 29)
+        Me.BtnMovePrevious.TabIndex = 15
+        Me.BtnMovePrevious.Text = "<"
+        Me.BtnMovePrevious.UseVisualStyleBackColor = False
         '
         'BtnMoveFirst
         '
@@ -1092,7 +1092,7 @@ Partial Class FrmAuftrage
     Friend WithEvents LblDatensatz As System.Windows.Forms.Label
     Friend WithEvents BtnMoveLast As System.Windows.Forms.Button
     Friend WithEvents BtnMoveNext As System.Windows.Forms.Button
-    Friend WithEvents BtnMovePrvious As System.Windows.Forms.Button
+    Friend WithEvents BtnMovePrevious As System.Windows.Forms.Button
     Friend WithEvents BtnMoveFirst As System.Windows.Forms.Button
     Friend WithEvents CmdSichern As System.Windows.Forms.Button
     Friend WithEvents CmdNew As System.Windows.Forms.Button

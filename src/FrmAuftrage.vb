@@ -379,7 +379,7 @@ L0:
         ZeigeDatensatzNr()
     End Sub
 
-    Private Sub BtnMovePrvious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMovePrvious.Click
+    Private Sub BtnMovePrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnMovePrevious.Click
         Positionen.bs_Positionsdaten.MovePrevious()
         ZeigeDatensatzNr()
     End Sub

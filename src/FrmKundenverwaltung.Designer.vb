@@ -153,12 +153,12 @@ Partial Class FrmKundenverwaltung
         Me.PnlKundenStamm = New System.Windows.Forms.Panel()
         Me.CmdAusgabe = New System.Windows.Forms.Button()
         Me.CmdProduktsuche = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.CmdAngebote = New System.Windows.Forms.Button()
         Me.CmdVerfolgKopf = New System.Windows.Forms.Button()
         Me.LblDatensatzNr = New System.Windows.Forms.Label()
         Me.cmdMoveLast = New System.Windows.Forms.Button()
         Me.cmdMoveNext = New System.Windows.Forms.Button()
-        Me.cmdMovePrvious = New System.Windows.Forms.Button()
+        Me.cmdMovePrevious = New System.Windows.Forms.Button()
         Me.cmdMoveFirst = New System.Windows.Forms.Button()
         Me.CmdSichern = New System.Windows.Forms.Button()
         Me.CmdNew = New System.Windows.Forms.Button()
@@ -172,15 +172,15 @@ Partial Class FrmKundenverwaltung
         Me.LblPlz_Ort = New System.Windows.Forms.Label()
         Me.LblStrasse = New System.Windows.Forms.Label()
         Me.LblFirma = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.CmdInternet = New System.Windows.Forms.Button()
         Me.ShapeContainer2 = New Microsoft.VisualBasic.PowerPacks.ShapeContainer()
         Me.RectangleShape2 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
         Me.TSucheKunden = New System.Windows.Forms.TabPage()
         Me.LblOperator = New System.Windows.Forms.Label()
-        Me.PnKdOhneVorganege = New System.Windows.Forms.Panel()
+        Me.PnlKdOhneVorgaenge = New System.Windows.Forms.Panel()
         Me.DGVKdOhneVorgaenge = New System.Windows.Forms.DataGridView()
         Me.RbNurNachAdressenSuchen = New System.Windows.Forms.RadioButton()
-        Me.RbAdrOheVorgang = New System.Windows.Forms.RadioButton()
+        Me.RbAdrOhneVorgang = New System.Windows.Forms.RadioButton()
         Me.RbKdMitAuf = New System.Windows.Forms.RadioButton()
         Me.RbKdMitAng = New System.Windows.Forms.RadioButton()
         Me.RbKdMitAngUndAuf = New System.Windows.Forms.RadioButton()
@@ -230,7 +230,7 @@ Partial Class FrmKundenverwaltung
         CType(Me.DGVKundeninfo, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.PnlKundenStamm.SuspendLayout()
         Me.TSucheKunden.SuspendLayout()
-        Me.PnKdOhneVorganege.SuspendLayout()
+        Me.PnlKdOhneVorgaenge.SuspendLayout()
         CType(Me.DGVKdOhneVorgaenge, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.PnlKdMitVorgaenge.SuspendLayout()
         CType(Me.DGVMitVorgaengen, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -287,7 +287,7 @@ Partial Class FrmKundenverwaltung
         Me.TPKundenstamm.Controls.Add(Me.LblPlz_Ort)
         Me.TPKundenstamm.Controls.Add(Me.LblStrasse)
         Me.TPKundenstamm.Controls.Add(Me.LblFirma)
-        Me.TPKundenstamm.Controls.Add(Me.Button1)
+        Me.TPKundenstamm.Controls.Add(Me.CmdInternet)
         Me.TPKundenstamm.Controls.Add(Me.ShapeContainer2)
         Me.TPKundenstamm.Location = New System.Drawing.Point(4, 22)
         Me.TPKundenstamm.Name = "TPKundenstamm"
@@ -1621,12 +1621,12 @@ Partial Class FrmKundenverwaltung
         Me.PnlKundenStamm.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PnlKundenStamm.Controls.Add(Me.CmdAusgabe)
         Me.PnlKundenStamm.Controls.Add(Me.CmdProduktsuche)
-        Me.PnlKundenStamm.Controls.Add(Me.Button2)
+        Me.PnlKundenStamm.Controls.Add(Me.CmdAngebote)
         Me.PnlKundenStamm.Controls.Add(Me.CmdVerfolgKopf)
         Me.PnlKundenStamm.Controls.Add(Me.LblDatensatzNr)
         Me.PnlKundenStamm.Controls.Add(Me.cmdMoveLast)
         Me.PnlKundenStamm.Controls.Add(Me.cmdMoveNext)
-        Me.PnlKundenStamm.Controls.Add(Me.cmdMovePrvious)
+        Me.PnlKundenStamm.Controls.Add(Me.cmdMovePrevious)
         Me.PnlKundenStamm.Controls.Add(Me.cmdMoveFirst)
         Me.PnlKundenStamm.Controls.Add(Me.CmdSichern)
         Me.PnlKundenStamm.Controls.Add(Me.CmdNew)
@@ -1660,16 +1660,16 @@ Partial Class FrmKundenverwaltung
         Me.CmdProduktsuche.Text = "Produktsuche"
         Me.CmdProduktsuche.UseVisualStyleBackColor = False
         '
-        'Button2
+        'CmdAngebote
         '
-        Me.Button2.BackColor = System.Drawing.Color.Gainsboro
-        Me.Button2.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button2.Location = New System.Drawing.Point(645, 10)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(83, 46)
-        Me.Button2.TabIndex = 80
-        Me.Button2.Text = "Angebote"
-        Me.Button2.UseVisualStyleBackColor = False
+        Me.CmdAngebote.BackColor = System.Drawing.Color.Gainsboro
+        Me.CmdAngebote.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CmdAngebote.Location = New System.Drawing.Point(645, 10)
+        Me.CmdAngebote.Name = "CmdAngebote"
+        Me.CmdAngebote.Size = New System.Drawing.Size(83, 46)
+        Me.CmdAngebote.TabIndex = 80
+        Me.CmdAngebote.Text = "Angebote"
+        Me.CmdAngebote.UseVisualStyleBackColor = False
         '
         'CmdVerfolgKopf
         '
@@ -1717,16 +1717,16 @@ Partial Class FrmKundenverwaltung
         Me.cmdMoveNext.Text = ">"
         Me.cmdMoveNext.UseVisualStyleBackColor = False
         '
-        'cmdMovePrvious
+        'cmdMovePrevious
         '
-        Me.cmdMovePrvious.BackColor = System.Drawing.Color.Gainsboro
-        Me.cmdMovePrvious.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold)
-        Me.cmdMovePrvious.Location = New System.Drawing.Point(53, 10)
-        Me.cmdMovePrvious.Name = "cmdMovePrvious"
-        Me.cmdMovePrvious.Size = New System.Drawing.Size(42, 46)
-        Me.cmdMovePrvious.TabIndex = 15
-        Me.cmdMovePrvious.Text = "<"
-        Me.cmdMovePrvious.UseVisualStyleBackColor = False
+        Me.cmdMovePrevious.BackColor = System.Drawing.Color.Gainsboro
+        Me.cmdMovePrevious.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.cmdMovePrevious.Location = New System.Drawing.Point(53, 10)
+        Me.cmdMovePrevious.Name = "cmdMovePrevious"
+        Me.cmdMovePrevious.Size = New System.Drawing.Size(42, 46)
+        Me.cmdMovePrevious.TabIndex = 15
+        Me.cmdMovePrevious.Text = "<"
+        Me.cmdMovePrevious.UseVisualStyleBackColor = False
         '
         'cmdMoveFirst
         '
@@ -1857,16 +1857,16 @@ Partial Class FrmKundenverwaltung
         Me.LblFirma.TabIndex = 0
         Me.LblFirma.Text = "Firma"
         '
-        'Button1
+        'CmdInternet
         '
-        Me.Button1.BackColor = System.Drawing.SystemColors.InactiveCaptionText
-        Me.Button1.Image = CType(resources.GetObject("Button1.Image"), System.Drawing.Image)
-        Me.Button1.Location = New System.Drawing.Point(929, 88)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(21, 25)
-        Me.Button1.TabIndex = 105
-        Me.Button1.Text = "IE"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.CmdInternet.BackColor = System.Drawing.SystemColors.InactiveCaptionText
+        Me.CmdInternet.Image = CType(resources.GetObject("CmdInternet.Image"), System.Drawing.Image)
+        Me.CmdInternet.Location = New System.Drawing.Point(929, 88)
+        Me.CmdInternet.Name = "CmdInternet"
+        Me.CmdInternet.Size = New System.Drawing.Size(21, 25)
+        Me.CmdInternet.TabIndex = 105
+        Me.CmdInternet.Text = "IE"
+        Me.CmdInternet.UseVisualStyleBackColor = False
         '
         'ShapeContainer2
         '
@@ -1887,9 +1887,9 @@ Partial Class FrmKundenverwaltung
         'TSucheKunden
         '
         Me.TSucheKunden.Controls.Add(Me.LblOperator)
-        Me.TSucheKunden.Controls.Add(Me.PnKdOhneVorganege)
+        Me.TSucheKunden.Controls.Add(Me.PnlKdOhneVorgaenge)
         Me.TSucheKunden.Controls.Add(Me.RbNurNachAdressenSuchen)
-        Me.TSucheKunden.Controls.Add(Me.RbAdrOheVorgang)
+        Me.TSucheKunden.Controls.Add(Me.RbAdrOhneVorgang)
         Me.TSucheKunden.Controls.Add(Me.RbKdMitAuf)
         Me.TSucheKunden.Controls.Add(Me.RbKdMitAng)
         Me.TSucheKunden.Controls.Add(Me.RbKdMitAngUndAuf)
@@ -1926,14 +1926,14 @@ Partial Class FrmKundenverwaltung
         Me.LblOperator.TabIndex = 111
         Me.LblOperator.Text = "Operator"
         '
-        'PnKdOhneVorganege
+        'PnlKdOhneVorgaenge
         '
-        Me.PnKdOhneVorganege.Controls.Add(Me.DGVKdOhneVorgaenge)
-        Me.PnKdOhneVorganege.Location = New System.Drawing.Point(20, 297)
-        Me.PnKdOhneVorganege.Name = "PnKdOhneVorganege"
-        Me.PnKdOhneVorganege.Size = New System.Drawing.Size(929, 236)
-        Me.PnKdOhneVorganege.TabIndex = 109
-        Me.PnKdOhneVorganege.Visible = False
+        Me.PnlKdOhneVorgaenge.Controls.Add(Me.DGVKdOhneVorgaenge)
+        Me.PnlKdOhneVorgaenge.Location = New System.Drawing.Point(20, 297)
+        Me.PnlKdOhneVorgaenge.Name = "PnlKdOhneVorgaenge"
+        Me.PnlKdOhneVorgaenge.Size = New System.Drawing.Size(929, 236)
+        Me.PnlKdOhneVorgaenge.TabIndex = 109
+        Me.PnlKdOhneVorgaenge.Visible = False
         '
         'DGVKdOhneVorgaenge
         '
@@ -1955,15 +1955,15 @@ Partial Class FrmKundenverwaltung
         Me.RbNurNachAdressenSuchen.Text = "Adressen  ohne Einschränkung suchen"
         Me.RbNurNachAdressenSuchen.UseVisualStyleBackColor = True
         '
-        'RbAdrOheVorgang
+        'RbAdrOhneVorgang
         '
-        Me.RbAdrOheVorgang.AutoSize = True
-        Me.RbAdrOheVorgang.Location = New System.Drawing.Point(522, 84)
-        Me.RbAdrOheVorgang.Name = "RbAdrOheVorgang"
-        Me.RbAdrOheVorgang.Size = New System.Drawing.Size(145, 17)
-        Me.RbAdrOheVorgang.TabIndex = 107
-        Me.RbAdrOheVorgang.Text = "Adressen ohne Vorgänge"
-        Me.RbAdrOheVorgang.UseVisualStyleBackColor = True
+        Me.RbAdrOhneVorgang.AutoSize = True
+        Me.RbAdrOhneVorgang.Location = New System.Drawing.Point(522, 84)
+        Me.RbAdrOhneVorgang.Name = "RbAdrOhneVorgang"
+        Me.RbAdrOhneVorgang.Size = New System.Drawing.Size(145, 17)
+        Me.RbAdrOhneVorgang.TabIndex = 107
+        Me.RbAdrOhneVorgang.Text = "Adressen ohne Vorgänge"
+        Me.RbAdrOhneVorgang.UseVisualStyleBackColor = True
         '
         'RbKdMitAuf
         '
@@ -2324,7 +2324,7 @@ Partial Class FrmKundenverwaltung
         Me.PnlKundenStamm.PerformLayout()
         Me.TSucheKunden.ResumeLayout(False)
         Me.TSucheKunden.PerformLayout()
-        Me.PnKdOhneVorganege.ResumeLayout(False)
+        Me.PnlKdOhneVorgaenge.ResumeLayout(False)
         CType(Me.DGVKdOhneVorgaenge, System.ComponentModel.ISupportInitialize).EndInit()
         Me.PnlKdMitVorgaenge.ResumeLayout(False)
         CType(Me.DGVMitVorgaengen, System.ComponentModel.ISupportInitialize).EndInit()

@@ -17,7 +17,7 @@ Partial Class FrmKundenverwaltung
     Friend WithEvents LblDatensatzNr As System.Windows.Forms.Label
     Friend WithEvents cmdMoveLast As System.Windows.Forms.Button
     Friend WithEvents cmdMoveNext As System.Windows.Forms.Button
-    Friend WithEvents cmdMovePrvious As System.Windows.Forms.Button
+    Friend WithEvents cmdMovePrevious As System.Windows.Forms.Button
     Friend WithEvents cmdMoveFirst As System.Windows.Forms.Button
     Friend WithEvents CmdSichern As System.Windows.Forms.Button
     Friend WithEvents CmdNew As System.Windows.Forms.Button
@@ -59,6 +59,6 @@ Partial Class FrmKundenverwaltung
     Friend WithEvents TxtInternet As System.Windows.Forms.TextBox
     Friend WithEvents LblBranche As System.Windows.Forms.Label
     Friend WithEvents LblInternet As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents CmdInternet As System.Windows.Forms.Button
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
 End Class

@@ -99,7 +99,7 @@ Partial Public Class FrmKundenverwaltung
             UebergabeAnKundenFenster()
             FormatierungDGVSucheKunden()
 
-        ElseIf RbAdrOheVorgang.Checked = True Then
+        ElseIf RbAdrOhneVorgang.Checked = True Then
             Call StarteSuche()
             If cFilter = Nothing Then
                 Kundenstamm.cKundenSql = Kundenstamm.cKundenSql & " ORDER BY FIRMA"
@@ -131,7 +131,7 @@ Partial Public Class FrmKundenverwaltung
         ' label keeps its old text.
         If PnlKdMitVorgaenge.Visible = True Then
             LblAnzGefundenerDaten.Text = aDGVSucheKunden(83, nSprache) & ": " & AnzahlDatenzeilen(DGVMitVorgaengen)
-        ElseIf PnKdOhneVorganege.Visible = True Then
+        ElseIf PnlKdOhneVorgaenge.Visible = True Then
             LblAnzGefundenerDaten.Text = aDGVSucheKunden(83, nSprache) & ": " & AnzahlDatenzeilen(DGVKdOhneVorgaenge)
         End If
 
@@ -295,7 +295,7 @@ Partial Public Class FrmKundenverwaltung
         CmdSichern.Text = aDGVSucheKunden(90, nSprache)
         CmdNew.Text = aDGVSucheKunden(91, nSprache)
         CmdProduktsuche.Text = aDGVSucheKunden(92, nSprache)
-        Button2.Text = aDGVSucheKunden(93, nSprache)
+        CmdAngebote.Text = aDGVSucheKunden(93, nSprache)
         CmdVerfolgKopf.Text = aDGVSucheKunden(94, nSprache)
         CmdEnde.Text = aDGVSucheKunden(95, nSprache)
         CmdLoescheDatensaetze.Text = aDGVSucheKunden(96, nSprache)
@@ -310,7 +310,7 @@ Partial Public Class FrmKundenverwaltung
         RbKdMitAngUndAuf.Text = aDGVSucheKunden(58, nSprache)
         RbKdMitAng.Text = aDGVSucheKunden(59, nSprache)
         RbKdMitAuf.Text = aDGVSucheKunden(60, nSprache)
-        RbAdrOheVorgang.Text = aDGVSucheKunden(61, nSprache)
+        RbAdrOhneVorgang.Text = aDGVSucheKunden(61, nSprache)
         RbNurNachAdressenSuchen.Text = aDGVSucheKunden(62, nSprache)
         cmdStarteSuche.Text = aDGVSucheKunden(63, nSprache)
 
@@ -334,7 +334,7 @@ Partial Public Class FrmKundenverwaltung
             MsgBox(ex.Message)
         End Try
 
-        PnKdOhneVorganege.Visible = False
+        PnlKdOhneVorgaenge.Visible = False
         DGVKdOhneVorgaenge.Visible = False
 
         PnlKdMitVorgaenge.Location = New System.Drawing.Point(20, 118)

@@ -46,7 +46,7 @@ Partial Public Class FrmKundenverwaltung
         Kundenstamm.FrmKundenAktiv = False
         End
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub CmdInternet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdInternet.Click
         Dim p As Process
         Dim PP As String
         PP = "iexplore.exe"
@@ -95,7 +95,7 @@ Partial Public Class FrmKundenverwaltung
         Kundenstamm.bs_KdStamm.MoveLast()
         ZeigeDatenSatzNr()
     End Sub
-    Private Sub cmdMovePrvious_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMovePrvious.Click
+    Private Sub cmdMovePrevious_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMovePrevious.Click
         Kundenstamm.bs_KdStamm.MovePrevious()
         ZeigeDatenSatzNr()
     End Sub
@@ -466,7 +466,7 @@ Partial Public Class FrmKundenverwaltung
 
         ' For addresses without transactions the customer is fetched first, so contacts and notes
         ' below load for that customer.
-        If RbAdrOheVorgang.Checked = True Then
+        If RbAdrOhneVorgang.Checked = True Then
             HoleKundenId()
         End If
         TabConKundenstamm.SelectedTab = TPKundenstamm

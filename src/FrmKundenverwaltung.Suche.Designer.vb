@@ -26,7 +26,7 @@ Partial Class FrmKundenverwaltung
     Friend WithEvents TB_9 As System.Windows.Forms.TabPage
     Friend WithEvents TB_0 As System.Windows.Forms.TabPage
     Friend WithEvents TB_Joker As System.Windows.Forms.TabPage
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents CmdAngebote As System.Windows.Forms.Button
     Friend WithEvents CmdProduktsuche As System.Windows.Forms.Button
     Friend WithEvents LblAnsTelefon As System.Windows.Forms.Label
     Friend WithEvents TxtAnsEMail As System.Windows.Forms.TextBox
@@ -56,12 +56,12 @@ Partial Class FrmKundenverwaltung
     Friend WithEvents PnlKdMitVorgaenge As System.Windows.Forms.Panel
     Friend WithEvents LblAnzGefundenerDaten As System.Windows.Forms.Label
     Friend WithEvents cmdStarteSuche As System.Windows.Forms.Button
-    Friend WithEvents RbAdrOheVorgang As System.Windows.Forms.RadioButton
+    Friend WithEvents RbAdrOhneVorgang As System.Windows.Forms.RadioButton
     Friend WithEvents RbKdMitAuf As System.Windows.Forms.RadioButton
     Friend WithEvents RbKdMitAng As System.Windows.Forms.RadioButton
     Friend WithEvents RbKdMitAngUndAuf As System.Windows.Forms.RadioButton
     Friend WithEvents RbNurNachAdressenSuchen As System.Windows.Forms.RadioButton
-    Friend WithEvents PnKdOhneVorganege As System.Windows.Forms.Panel
+    Friend WithEvents PnlKdOhneVorgaenge As System.Windows.Forms.Panel
     Friend WithEvents DGVKdOhneVorgaenge As System.Windows.Forms.DataGridView
     Friend WithEvents SpracheToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DeutschToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -101,7 +101,7 @@ Partial Public Class FrmKundenverwaltung
     ''' Offer variant of the tracking window: rows with ANGNR, descending by ANGAM. A new window is
     ''' created on every click.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub CmdAngebote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdAngebote.Click
         frmAuftrag = Nothing
         frmAuftrag = New FrmAuftrage
         frmAuftrag.MdiParent = MDIStart
@@ -191,7 +191,7 @@ Partial Public Class FrmKundenverwaltung
                 Kundenstamm.cKundenSql = Kundenstamm.cKundenSql & " AND ISNULL(AUFNR)"
                 Kundenstamm.cKundenDataMember = "KUNDENSTAMM"
 
-            ElseIf RbAdrOheVorgang.Checked Then
+            ElseIf RbAdrOhneVorgang.Checked Then
                 ' "Without tracking" and no selection both list all visible customers with no
                 ' join.
                 Kundenstamm.cKundenSql = "SELECT * FROM KUNDENSTAMM WHERE NOT AUSBLENDEN"
@@ -238,9 +238,9 @@ Partial Public Class FrmKundenverwaltung
     ''' time.
     ''' </summary>
     Private Sub RbNurNachAdressenSuchen_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RbNurNachAdressenSuchen.CheckedChanged, RbKdMitAuf.CheckedChanged, RbKdMitAng.CheckedChanged, RbKdMitAngUndAuf.CheckedChanged
-        PnKdOhneVorganege.Visible = False
+        PnlKdOhneVorgaenge.Visible = False
         DGVKdOhneVorgaenge.Visible = False
-        ' Same location and size as PnKdOhneVorganege, so the two panels share one spot and only
+        ' Same location and size as PnlKdOhneVorgaenge, so the two panels share one spot and only
         ' one is visible.
         PnlKdMitVorgaenge.Location = New Point(20, 118)
         PnlKdMitVorgaenge.Size = New Size(929, 433)
@@ -253,7 +253,7 @@ Partial Public Class FrmKundenverwaltung
         LblAnzGefundenerDaten.Text = aDGVSucheKunden(83, nSprache) & ": " & AnzahlDatenzeilen(DGVMitVorgaengen)
 
         cmdMoveFirst.Visible = True
-        cmdMovePrvious.Visible = True
+        cmdMovePrevious.Visible = True
         LblDatensatzNr.Visible = True
         cmdMoveNext.Visible = True
         cmdMoveLast.Visible = True
@@ -262,11 +262,11 @@ Partial Public Class FrmKundenverwaltung
         PnlKdMitVorgaenge.Visible = True
     End Sub
 
-    Private Sub RbAdrOheVorgang_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RbAdrOheVorgang.CheckedChanged
+    Private Sub RbAdrOhneVorgang_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RbAdrOhneVorgang.CheckedChanged
         PnlKdMitVorgaenge.Visible = False
         DGVMitVorgaengen.Visible = False
-        PnKdOhneVorganege.Location = New Point(20, 118)
-        PnKdOhneVorganege.Size = New Size(929, 433)
+        PnlKdOhneVorgaenge.Location = New Point(20, 118)
+        PnlKdOhneVorgaenge.Size = New Size(929, 433)
 
         DGVKdOhneVorgaenge.Location = New Point(6, 3)
         DGVKdOhneVorgaenge.Size = New Size(909, 427)
@@ -275,11 +275,11 @@ Partial Public Class FrmKundenverwaltung
         LblAnzGefundenerDaten.Text = aDGVSucheKunden(83, nSprache) & ": " & AnzahlDatenzeilen(DGVKdOhneVorgaenge)
         ' Record navigation follows bs_KdStamm, which this grid does not use, so it is hidden.
         cmdMoveFirst.Visible = False
-        cmdMovePrvious.Visible = False
+        cmdMovePrevious.Visible = False
         LblDatensatzNr.Visible = False
         cmdMoveNext.Visible = False
         cmdMoveLast.Visible = False
-        PnKdOhneVorganege.Visible = True
+        PnlKdOhneVorgaenge.Visible = True
     End Sub
 
     Private Sub DeutschToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeutschToolStripMenuItem.Click

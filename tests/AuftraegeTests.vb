@@ -12,7 +12,7 @@ Public Class AuftraegeTests
     End Function
 
     Private Shared Function Angebote(ByVal kv As FrmKundenverwaltung) As FrmAuftrage
-        kv.Button2.PerformClick()
+        kv.CmdAngebote.PerformClick()
         Return frmAuftrag
     End Function
 

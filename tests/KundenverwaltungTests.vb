@@ -45,7 +45,7 @@ Public Class KundenverwaltungTests
         Assert.Equal({"Messe"}, Zeilen(kv.DGVKundeninfo, "Kategorie"))
         kv.cmdMoveLast.PerformClick()
         Assert.Equal("Epsilon Bau", kv.TxtFirma.Text)
-        kv.cmdMovePrvious.PerformClick()
+        kv.cmdMovePrevious.PerformClick()
         Assert.Equal("Delta O'Neil", kv.TxtFirma.Text)
         kv.cmdMoveFirst.PerformClick()
         Assert.Equal("Alpha Maschinenbau", kv.TxtFirma.Text)
@@ -65,7 +65,7 @@ Public Class KundenverwaltungTests
     <InlineData("RbKdMitAngUndAuf", "Alpha Maschinenbau|Gamma Foods")>
     <InlineData("RbKdMitAng", "Alpha Maschinenbau|Beta Chemie")>
     <InlineData("RbKdMitAuf", "Alpha Maschinenbau|Gamma Foods")>
-    <InlineData("RbAdrOheVorgang", "Delta O'Neil|Epsilon Bau")>
+    <InlineData("RbAdrOhneVorgang", "Delta O'Neil|Epsilon Bau")>
     <InlineData("RbNurNachAdressenSuchen", "Alpha Maschinenbau|Beta Chemie|Delta O'Neil|Epsilon Bau|Gamma Foods")>
     Public Sub Kriteriensuche_JederModusListetSeineKundenOhneAusgeblendete(ByVal modus As String, ByVal erwartet As String)
         Dim kv As FrmKundenverwaltung = Starte()
@@ -79,10 +79,10 @@ Public Class KundenverwaltungTests
     Public Sub Trefferzahl_OhneLeerzeile_AuchBeimWechselDerSuchart()
         Dim kv As FrmKundenverwaltung = Starte()
         Dim anzahl As String = aDGVSucheKunden(83, nSprache) & ": "
-        Suche(kv, kv.RbAdrOheVorgang)
+        Suche(kv, kv.RbAdrOhneVorgang)
         Assert.Empty(Suche(kv, kv.RbNurNachAdressenSuchen, "Firma", "=", "X"))
         Assert.Equal(anzahl & "0", kv.LblAnzGefundenerDaten.Text)
-        kv.RbAdrOheVorgang.Checked = True
+        kv.RbAdrOhneVorgang.Checked = True
         Assert.Equal(anzahl & "2", kv.LblAnzGefundenerDaten.Text)
         kv.RbKdMitAng.Checked = True
         Assert.Equal(anzahl & "0", kv.LblAnzGefundenerDaten.Text)
@@ -123,7 +123,7 @@ Public Class KundenverwaltungTests
         Assert.Equal("Beta Chemie", kv.TxtFirma.Text)
         Assert.Equal({"Messe"}, Zeilen(kv.DGVKundeninfo, "Kategorie"))
 
-        Suche(kv, kv.RbAdrOheVorgang)
+        Suche(kv, kv.RbAdrOhneVorgang)
         kv.DGVKdOhneVorgaenge.CurrentCell = kv.DGVKdOhneVorgaenge.Rows(1).Cells(0)
         kv.CmdZurueckKundenStamm.PerformClick()
         Assert.Same(kv.TPKundenstamm, kv.TabConKundenstamm.SelectedTab)
@@ -135,14 +135,14 @@ Public Class KundenverwaltungTests
     Public Sub AdressenOhneVorgaenge_LeereFelderUndKundennummerUeber32767()
         Dim kv As FrmKundenverwaltung = Starte("INSERT INTO KUNDENSTAMM (ID,Firma,Zusatz_1,AUSBLENDEN) VALUES (8,'Eta Leer',NULL,0),(40000,'Omega Tools','',0);" &
                                                "INSERT INTO VERFOLGKOPF (VERFOLGID,KDID,ANGNR) VALUES (40,40000,'ANG-40')")
-        Assert.Equal(0, Meldungen(Sub() Assert.Equal({"Delta O'Neil", "Epsilon Bau", "Eta Leer"}, Suche(kv, kv.RbAdrOheVorgang))))
+        Assert.Equal(0, Meldungen(Sub() Assert.Equal({"Delta O'Neil", "Epsilon Bau", "Eta Leer"}, Suche(kv, kv.RbAdrOhneVorgang))))
         Assert.Equal("", kv.DGVKdOhneVorgaenge.Rows(2).Cells("Zusatz_1").Value)
     End Sub
 
     <Fact>
     Public Sub LeereTrefferliste_KopfklickDoppelklickUndZurueck()
         Dim kv As FrmKundenverwaltung = Starte()
-        Assert.Empty(Suche(kv, kv.RbAdrOheVorgang, "Firma", "=", "X"))
+        Assert.Empty(Suche(kv, kv.RbAdrOhneVorgang, "Firma", "=", "X"))
         kv.CmdZurueckKundenStamm.PerformClick()
         kv.TabConKundenstamm.SelectedTab = kv.TSucheKunden
         Zelle(kv.DGVKdOhneVorgaenge, 0, "OnCellDoubleClick")
@@ -159,7 +159,7 @@ Public Class KundenverwaltungTests
         Meldungen(Sub() kv = Starte("DELETE FROM KUNDENSTAMM"))
         Assert.Equal("", kv.TxtKDID.Text)
         Meldungen(Sub()
-                      For Each knopf As Button In {kv.CmdVerfolgKopf, kv.Button2}
+                      For Each knopf As Button In {kv.CmdVerfolgKopf, kv.CmdAngebote}
                           knopf.PerformClick()
                           Assert.Contains("WHERE KDID=0 AND", cSqlVerfolgKopf)
                           Assert.Empty(Zeilen(frmAuftrag.DGVVerfolgKopf, "VERFOLGID"))
@@ -245,7 +245,7 @@ Public Class KundenverwaltungTests
         Dim pfad As String = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", ordner & ":" & pfad)
         Try
-            kv.Button1.PerformClick()
+            kv.CmdInternet.PerformClick()
         Finally
             Environment.SetEnvironmentVariable("PATH", pfad)
         End Try
