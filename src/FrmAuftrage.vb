@@ -429,7 +429,7 @@ L0:
         End Try
     End Sub
 
-    Private Sub CmdEnde_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdEnde.Click
+    Private Sub CmdEnde_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdEnde.Click
         Verfolg.FrmAufKopfAktiv = False
         Me.Close()
     End Sub

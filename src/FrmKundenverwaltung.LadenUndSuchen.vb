@@ -84,7 +84,7 @@ Partial Public Class FrmKundenverwaltung
                 Kundenstamm.cKundenSql = Kundenstamm.cKundenSql & " ORDER BY FIRMA"
             End If
             UebergabeAnKundenFenster()
-            FormatierungDGVSucheKunden()
+            FormatierungDGVMitVorgaengen()
         ElseIf RbKdMitAngUndAuf.Checked = True Then
             ''Suche nach Kunden mit Angebot und Kunden mit Auftragg
 
@@ -97,7 +97,7 @@ Partial Public Class FrmKundenverwaltung
                 Kundenstamm.cKundenSql = Kundenstamm.cKundenSql & " ORDER BY FIRMA"
             End If
             UebergabeAnKundenFenster()
-            FormatierungDGVSucheKunden()
+            FormatierungDGVMitVorgaengen()
 
         ElseIf RbAdrOhneVorgang.Checked = True Then
             Call StarteSuche()
@@ -123,7 +123,7 @@ Partial Public Class FrmKundenverwaltung
                 Kundenstamm.cKundenSql = Kundenstamm.cKundenSql & " ORDER BY FIRMA"
             End If
             UebergabeAnKundenFenster()
-            FormatierungDGVSucheKunden()
+            FormatierungDGVMitVorgaengen()
 
         End If
 

@@ -91,15 +91,15 @@ Partial Public Class FrmKundenverwaltung
         ' After each move the counter, contacts and notes are refreshed for the new position.
         ZeigeDatenSatzNr()
     End Sub
-    Private Sub cmdMoveLast_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMoveLast.Click
+    Private Sub cmdMoveLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMoveLast.Click
         Kundenstamm.bs_KdStamm.MoveLast()
         ZeigeDatenSatzNr()
     End Sub
-    Private Sub cmdMovePrevious_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMovePrevious.Click
+    Private Sub cmdMovePrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMovePrevious.Click
         Kundenstamm.bs_KdStamm.MovePrevious()
         ZeigeDatenSatzNr()
     End Sub
-    Private Sub cmdMoveFirst_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMoveFirst.Click
+    Private Sub cmdMoveFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMoveFirst.Click
         Kundenstamm.bs_KdStamm.MoveFirst()
         ZeigeDatenSatzNr()
     End Sub
@@ -162,7 +162,7 @@ Partial Public Class FrmKundenverwaltung
             .Columns("Ort").Visible = True
         End With
     End Sub
-    Private Sub FormatierungDGVSucheKunden()
+    Private Sub FormatierungDGVMitVorgaengen()
         Dim nX As Integer = 0
         With DGVMitVorgaengen
             If RbNurNachAdressenSuchen.Checked = False Then
@@ -419,7 +419,7 @@ Partial Public Class FrmKundenverwaltung
         End Try
     End Sub
 
-    Private Sub TStrpZoomKdInfo_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TStrpZoomKdInfo.Click
+    Private Sub TStrpZoomKdInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TStrpZoomKdInfo.Click
         With FrmZoomKundeninfo
             .TxtKundeninfo.Text = TxtKundeninfo.Text
             .ShowDialog()

@@ -4,7 +4,7 @@ Partial Public Class FrmKundenverwaltung
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub DGVSucheKunden_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVMitVorgaengen.CellClick
+    Private Sub DGVMitVorgaengen_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGVMitVorgaengen.CellClick
         ' Keeps the binding source position, and so the record counter, in step with the clicked
         ' grid row. This relies on the grid listing rows in the same order as bs_KdStamm. A header
         ' click on an empty grid has no current row.
@@ -153,7 +153,7 @@ Partial Public Class FrmKundenverwaltung
         End If
     End Sub
 
-    Private Sub DGVSucheKunden_RowDividerDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowDividerDoubleClickEventArgs) Handles DGVMitVorgaengen.RowDividerDoubleClick
+    Private Sub DGVMitVorgaengen_RowDividerDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowDividerDoubleClickEventArgs) Handles DGVMitVorgaengen.RowDividerDoubleClick
         MsgBox("OK")
     End Sub
 

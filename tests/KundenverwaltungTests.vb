@@ -149,7 +149,7 @@ Public Class KundenverwaltungTests
         Assert.Equal(5, Kundenstamm.bs_KdStamm.Count)
         Assert.Empty(Suche(kv, kv.RbNurNachAdressenSuchen, "Firma", "=", "X"))
         ' The CellClick that a column header click raises on .NET.
-        GetType(FrmKundenverwaltung).GetMethod("DGVSucheKunden_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(kv, {kv.DGVMitVorgaengen, New DataGridViewCellEventArgs(0, -1)})
+        GetType(FrmKundenverwaltung).GetMethod("DGVMitVorgaengen_CellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(kv, {kv.DGVMitVorgaengen, New DataGridViewCellEventArgs(0, -1)})
     End Sub
 
     <Fact>
