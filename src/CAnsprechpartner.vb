@@ -13,7 +13,7 @@ Public Class CAnsprechpartner
     Public Property Abteilung As String
     Public Property Verantwortlich As String
     Public Property Briefanrede As String
-    Public Property LetzerKontakt As String
+    Public Property LetzterKontakt As String
     Public Property Telefon As String
     Public Property Telefax As String
     Public Property EMail As String

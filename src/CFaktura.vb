@@ -230,7 +230,7 @@ Public Class CFaktura
     ''' Fills Cmb with group names and CmbHidden with the WG codes at the same indexes. Returns
     ''' CmbHidden, or Nothing if anything failed, after showing the error.
     ''' </summary>
-    Public Shared Function LadeWarenruppen(ByVal cSql As String, ByVal cMember As String, _
+    Public Shared Function LadeWarengruppen(ByVal cSql As String, ByVal cMember As String, _
                                            ByVal CmbHidden As Object, ByRef Cmb As Object) As Object
 
         Dim BackVal = Nothing

@@ -597,10 +597,10 @@ Public Class CPositionsdaten
     Public Function NeuePosNr(ByVal DGVPositionsdaten) As String
         Dim PosNr As String
         Dim letzte_Position As Long
-        Dim cDummy As Integer
+        Dim nPunkt As Integer
 
         letzte_Position = 0
-        cDummy = 0
+        nPunkt = 0
         NeuePosNr = "001"
 
         Try
@@ -617,26 +617,26 @@ Public Class CPositionsdaten
 
             'abfragen ob positionen erfasst sind
 
-            cDummy = InStr(PosNr, ".")
+            nPunkt = InStr(PosNr, ".")
 
             If PosNr = "" Then
                 PosNr = "001"
                 NeuePosNr = PosNr
                 Exit Function
             Else
-                If cDummy > 0 Then
+                If nPunkt > 0 Then
                     ' Sub-position example: "003.04" becomes "003.05" and "003.09" becomes
                     ' "003.10". The result leaves the function here, so LetztePositionsNr is set
                     ' only for main positions.
-                    letzte_Position = Convert.ToUInt32(Mid(PosNr, cDummy + 1))
+                    letzte_Position = Convert.ToUInt32(Mid(PosNr, nPunkt + 1))
                     letzte_Position = letzte_Position + 1
 
                     Select Case letzte_Position
                         Case Is <= 9
                             ' One leading zero keeps sub numbers below 10 two digits wide.
-                            PosNr = Mid(PosNr, 1, cDummy) & "0" & Convert.ToString(letzte_Position)
+                            PosNr = Mid(PosNr, 1, nPunkt) & "0" & Convert.ToString(letzte_Position)
                         Case Is >= 10, Is <= 99
-                            PosNr = Mid(PosNr, 1, cDummy) & Convert.ToString(letzte_Position)
+                            PosNr = Mid(PosNr, 1, nPunkt) & Convert.ToString(letzte_Position)
                     End Select
                     NeuePosNr = PosNr
                     Exit Function
@@ -698,7 +698,7 @@ Public Class CPositionsdaten
     Public Function PositionenNeuNumerieren(ByRef DGVPositionsdaten) As Boolean
         Dim zeile As Long
         Dim cZeilenArray() As String
-        Dim cPosetition As String
+        Dim cPosition As String
         Dim zeile_Up As Integer
         Dim zeile_low As Integer
         Dim cPos As String
@@ -709,7 +709,7 @@ Public Class CPositionsdaten
         zeile_low = 0
         cPos = Nothing
         cZeilenArray = Nothing
-        cPosetition = Nothing
+        cPosition = Nothing
         cHauptposition = Nothing
         PositionenNeuNumerieren = False
 
@@ -760,15 +760,15 @@ Public Class CPositionsdaten
                     zeile_low = zeile_low + 1
                     ' Sub numbers are written unpadded here, e.g. "001.1"; NeueUnterposition_1
                     ' pads them to "001.01" afterwards.
-                    cPosetition = cPos & "." & zeile_low
-                    DGVPositionsdaten.Rows(zeile).Cells("PosNr").Value = cPosetition
+                    cPosition = cPos & "." & zeile_low
+                    DGVPositionsdaten.Rows(zeile).Cells("PosNr").Value = cPosition
                     cHauptposition = cZeilenArray(0)
 
                 ElseIf cZeilenArray.Length = 3 Then
                     ' Three-part numbers keep their second and third parts; only the main part is
                     ' renumbered.
-                    cPosetition = cPos & "." & cZeilenArray(1) & "." & cZeilenArray(2)
-                    DGVPositionsdaten.Rows(zeile).Cells("PosNr").Value = cPosetition
+                    cPosition = cPos & "." & cZeilenArray(1) & "." & cZeilenArray(2)
+                    DGVPositionsdaten.Rows(zeile).Cells("PosNr").Value = cPosition
                     cHauptposition = cZeilenArray(0)
 
                 Else
@@ -931,7 +931,7 @@ Public Class CPositionsdaten
     ''' Clears the item fields of the shared instance ModStart.Positionen. Nothing turns the Double
     ''' properties and the Long ZeilenIndex into 0.
     ''' </summary>
-    Public Sub ResetPositonsdaten()
+    Public Sub ResetPositionsdaten()
         Try
 
 
@@ -1029,7 +1029,7 @@ Public Class CPositionsdaten
         ' only then are the text boxes bound to it. Errors while clearing are ignored.
         Try
             'Leeren
-            Call InternePositionCLear()
+            Call InternePositionClear()
         Catch ex As Exception
 
         End Try
@@ -1128,7 +1128,7 @@ Public Class CPositionsdaten
 
     End Sub
 
-    Private Sub InternePositionCLear()
+    Private Sub InternePositionClear()
 
         txtInternerBestCode.DataBindings.Clear()
         txtTatsMenge.DataBindings.Clear()
@@ -1389,7 +1389,7 @@ Public Class CPositionsdaten
     ''' start a new main number. ErsteMarkierteZeile and LetzteMarkierteZeile receive the lower and
     ''' upper index of the range. Returns False and shows the message on error.
     ''' </summary>
-    Public Function MakierteZeile(ByVal DGVPositionsdaten As Object, ByRef NeuerNummer() As Integer) As Boolean
+    Public Function MarkierteZeile(ByVal DGVPositionsdaten As Object, ByRef NeuerNummer() As Integer) As Boolean
         Dim row As DataGridViewRow
         Dim Deletezeile As Integer
         Dim n_row As Integer
@@ -1449,9 +1449,9 @@ Public Class CPositionsdaten
             ' Stored on the shared instance, not on Me.
             ModStart.Positionen.ErsteMarkierteZeile = Deletezeile
             ModStart.Positionen.LetzteMarkierteZeile = l_row
-            MakierteZeile = True
+            MarkierteZeile = True
         Catch ex As Exception
-            MakierteZeile = False
+            MarkierteZeile = False
             MsgBox(ex.Message)
         End Try
 

@@ -10,7 +10,7 @@ Public Class FrmAuftrage
     ''' <summary>
     ''' This holds the zero-based position in the line item list.
     ''' </summary>
-    Private dblPos As Integer
+    Private nPos As Integer
     Private lNeu As Boolean = False
 
     Private Sub DGVAuftragsFormatierung()
@@ -359,13 +359,13 @@ L0:
         llcount = Positionen.bs_Positionsdaten.Count()
         ' Position is zero-based, so the first of five rows shows as "1 von 5".
         Me.LblDatensatz.Text = Positionen.bs_Positionsdaten.Position() + 1 & " von " & llcount
-        dblPos = Me.BindingContext(Positionen.bs_Positionsdaten).Position
+        nPos = Me.BindingContext(Positionen.bs_Positionsdaten).Position
 
         ' A negative position means there is no current row, so the grid falls back to its first
         ' row.
-        If dblPos >= 0 Then
+        If nPos >= 0 Then
             If Not lNeu Then
-                Me.DGVPositionsdaten.CurrentCell = Me.DGVPositionsdaten.Item(1, dblPos)
+                Me.DGVPositionsdaten.CurrentCell = Me.DGVPositionsdaten.Item(1, nPos)
             Else
                 Me.DGVPositionsdaten.CurrentCell = Me.DGVPositionsdaten.Item(1, Positionen.bs_Positionsdaten.Count)
             End If

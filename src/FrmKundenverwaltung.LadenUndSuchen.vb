@@ -61,7 +61,7 @@ Partial Public Class FrmKundenverwaltung
             .Telefax = TxtAnsTelefax.Text
             .EMail = TxtAnsEMail.Text
             .Bemerkung = TxtAnsBemerkung.Text
-            .LetzerKontakt = TxtAnspLetzterKontakt.Text
+            .LetzterKontakt = TxtAnspLetzterKontakt.Text
             ' Same rule as the customer ID: AnsId must hold a numeric value.
             .AnsId = CLng(TxtAnsId.Text)
         End With

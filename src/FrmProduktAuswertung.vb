@@ -38,7 +38,7 @@ Public Class FrmProduktAuswertung
         Next i
         CmbJahr.SelectedIndex = 0
 
-        CmbHiddenWarengruppe = CFaktura.LadeWarenruppen("SELECT * FROM Warengruppe", "Warengruppe", CmbHiddenWarengruppe, CmbWarengruppe)
+        CmbHiddenWarengruppe = CFaktura.LadeWarengruppen("SELECT * FROM Warengruppe", "Warengruppe", CmbHiddenWarengruppe, CmbWarengruppe)
 
         SprachModul()
 

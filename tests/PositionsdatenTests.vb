@@ -42,7 +42,7 @@ Public Class PositionsdatenTests
                 g.Rows(i).Selected = True
             Next
             Dim neu() As Integer = Nothing
-            Assert.True(Positionen.MakierteZeile(g, neu))
+            Assert.True(Positionen.MarkierteZeile(g, neu))
             Assert.Equal({0, 0, 0, 2, 3}, neu.OrderBy(Function(n) n))
             Assert.Equal(1, Positionen.ErsteMarkierteZeile)
             Assert.Equal(3, Positionen.LetzteMarkierteZeile)
@@ -51,7 +51,7 @@ Public Class PositionsdatenTests
             For i As Integer = 2 To 0 Step -1
                 g.Rows(i).Selected = True
             Next
-            Assert.True(Positionen.MakierteZeile(g, neu))
+            Assert.True(Positionen.MarkierteZeile(g, neu))
             Assert.Equal(0, Positionen.ErsteMarkierteZeile)
             Assert.Equal(2, Positionen.LetzteMarkierteZeile)
         End Using
@@ -94,7 +94,7 @@ Public Class PositionsdatenTests
         Positionen.Artikelbezeichnung = "Pumpe"
         Positionen.Menge = 3
         Positionen.PosId = "7"
-        Positionen.ResetPositonsdaten()
+        Positionen.ResetPositionsdaten()
         Assert.Null(Positionen.Artikelbezeichnung)
         Assert.Equal(0.0, Positionen.Menge)
         Assert.Equal("-1", Positionen.PosId)
