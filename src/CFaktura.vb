@@ -168,8 +168,6 @@ Public Class CFaktura
     ''' </summary>
     Public Sub OeffneAuftragsDatenbank(ByVal cSql As String, ByVal cDataMember As String)
 
-        Dim Rueck As Integer
-
 
         ' Adapter, table and view are stored on the Verfolg instance, not on the object this
         ' method is called on.
@@ -192,7 +190,7 @@ Public Class CFaktura
 
             ' Zuerst den Speicher Datatable mit dem Inhalt des DataAdapters füllen
             Verfolg.conn.Open()
-            Rueck = Verfolg.da_AufKopf.Fill(Verfolg.dt_AufKopf)
+            Verfolg.da_AufKopf.Fill(Verfolg.dt_AufKopf)
             Verfolg.conn.Close()
 
             'Suchen in der Datatable
@@ -352,8 +350,6 @@ Public Class CFaktura
     ''' </summary>
     Public Sub OeffneProduktDatenbank(ByVal cSql As String, ByVal cDataMember As String)
 
-        Dim Rueck As Integer
-
         Try
 
             'neuen In- Speicher der Klasse mit Inhalt aufbauen
@@ -369,7 +365,7 @@ Public Class CFaktura
 
             ' Zuerst den Speicher Datatable mit dem Inhalt des DataAdapters füllen
             Verfolg.ProdSucheConn.Open()
-            Rueck = Verfolg.da_ProdSuche.Fill(Verfolg.dt_ProdSuche)
+            Verfolg.da_ProdSuche.Fill(Verfolg.dt_ProdSuche)
             Verfolg.ProdSucheConn.Close()
 
             'Suchen in der Datatable

@@ -88,14 +88,13 @@ Public Class CPositionsdaten
         'Funktion um Datenbanken zu öffnen
 
 
-        Dim Anweisung As String = cSql
         Dim ds As DataSet
 
         ' Loads the rows of cSql into a new DataSet under the table name cDataMember. On any error
         ' the message is shown and Nothing is returned, so callers must test for Nothing before
         ' using the result.
         Try
-            da_Positionsdaten = New OleDbDataAdapter(Anweisung, ModStart.Positionen.conn)
+            da_Positionsdaten = New OleDbDataAdapter(cSql, ModStart.Positionen.conn)
             ' AddWithKey copies the primary key into the DataTable schema, so rows can later be
             ' matched by key, as Merge does.
             da_Positionsdaten.MissingSchemaAction = MissingSchemaAction.AddWithKey
@@ -179,8 +178,7 @@ Public Class CPositionsdaten
             ' Enter is turned into a Tab keystroke so focus moves to the next control. No value is
             ' assigned, so the function returns Nothing for this key.
             Case 13
-                Dim cEnter As String = vbTab     'Tablaut
-                SendKeys.Send(cEnter)
+                SendKeys.Send(vbTab)
             ' 44 is the comma and 48 to 57 are the digits.
             Case 44, 48 To 57
                 PruefeZiffernEingabe = Key
@@ -1073,8 +1071,7 @@ Public Class CPositionsdaten
     ''' </summary>
     Public Function SucheInternePosition(ByVal cFilter As String) As Boolean
 
-        Dim dv As System.Data.DataView = Nothing
-        dv = New DataView(dt_InternePositionsdaten)
+        Dim dv As New DataView(dt_InternePositionsdaten)
         Try
             dv.RowFilter = cFilter
             ' The view is the list itself, so the table name set by the loading is dropped first.
@@ -1268,13 +1265,12 @@ Public Class CPositionsdaten
     Private Function OeffneInternePositionsDatenbank(ByVal cSql As String) As DataSet
 
 
-        Dim Anweisung As String = cSql
         Dim ds As DataSet
 
         Try
             ' The adapter uses the shared connection, whose string holds the password part. The
             ' table name "Position_Intern" is what the binding, the search and the save all look up.
-            da_InternePositionsdaten = New OleDbDataAdapter(Anweisung, ModStart.Positionen.conn)
+            da_InternePositionsdaten = New OleDbDataAdapter(cSql, ModStart.Positionen.conn)
 
             da_InternePositionsdaten.MissingSchemaAction = MissingSchemaAction.AddWithKey
 
@@ -1481,11 +1477,10 @@ Public Class CPositionsdaten
         'öffnen der Tabelle Zusatzdaten Positionen
 
 
-        Dim Anweisung As String = cSql
         Dim ds As DataSet
 
         Try
-            da_ZusatzPositionsdaten = New OleDbDataAdapter(Anweisung, conn)
+            da_ZusatzPositionsdaten = New OleDbDataAdapter(cSql, conn)
 
             da_ZusatzPositionsdaten.MissingSchemaAction = MissingSchemaAction.AddWithKey
 

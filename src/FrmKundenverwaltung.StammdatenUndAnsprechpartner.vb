@@ -47,10 +47,7 @@ Partial Public Class FrmKundenverwaltung
         End
     End Sub
     Private Sub CmdInternet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdInternet.Click
-        Dim p As Process
-        Dim PP As String
-        PP = "iexplore.exe"
-        p = System.Diagnostics.Process.Start(PP, TxtInternet.Text)
+        Process.Start("iexplore.exe", TxtInternet.Text)
     End Sub
     Private Function AnzahlDatenzeilen(ByVal dgv As DataGridView) As Integer
         ' The empty line for a new row at the end is no customer.
@@ -63,7 +60,7 @@ Partial Public Class FrmKundenverwaltung
             ges = Kundenstamm.bs_KdStamm.Count
             ' Position is zero-based, so the first of 12 records reads "1 … 12"; the word between
             ' comes from language entry 67.
-            LblDatensatzNr.Text = CStr(Kundenstamm.bs_KdStamm.Position + 1 & " " & aDGVSucheKunden(67, nSprache) & " " & ges)
+            LblDatensatzNr.Text = Kundenstamm.bs_KdStamm.Position + 1 & " " & aDGVSucheKunden(67, nSprache) & " " & ges
             SteuerungAnsprechpartner()
             SteuerungKundeninfo()
             ' CLng throws on an empty or non-numeric KDID, as on a freshly added row, and the
@@ -451,7 +448,7 @@ Partial Public Class FrmKundenverwaltung
     End Sub
 
     Private Sub TxtSuSuchbegriff1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtSuSuchbegriff1.KeyPress, TxtSuSuchbegriff2.KeyPress
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
 
         End If
     End Sub
