@@ -1032,7 +1032,7 @@ Public Class CPositionsdaten
 
         End Try
         Try
-            '(1) nach der Referenzierung auf Datenbank
+            'nach der Referenzierung auf Datenbank
             'die vorm Programmstart ausgewählt wurde
 
             'ds laden
@@ -1049,13 +1049,13 @@ Public Class CPositionsdaten
             ' DGVTmp is never shown; SucheInternePosition uses it to count filtered rows.
             DGVTmp.DataSource = ds
             DGVTmp.DataMember = "Position_Intern"
-            '(2) mit DaBinding verbinden
+            'mit DaBinding verbinden
 
             BindePositionenIntern(ds, txtInternerBestCode, txtTatsMenge, txtExternerBestCode, txtKdId, txtAnsId, _
                             txtKalkulationsID, txtArtikelID, txtVerfolgId, txtStuecklistenID, txtPosId)
 
 
-            '(3) Datentablle erzeugen
+            'Datentabelle erzeugen
             ModStart.Positionen.dt_InternePositionsdaten = ds.Tables("Position_Intern")
 
 
@@ -1111,7 +1111,7 @@ Public Class CPositionsdaten
                                        ByVal StuecklistenID As Object, _
                                        ByVal PosId As Object)
 
-        '0. Binden
+        'Binden
         InternerBestCode.DataBindings.Add(New System.Windows.Forms.Binding("Text", ModStart.Positionen.bs_InternePositionsdaten, "InternerBestCode", True))
         TatsMenge.DataBindings.Add(New System.Windows.Forms.Binding("Text", ModStart.Positionen.bs_InternePositionsdaten, "TatsMenge", True))
         ExternerBestCode.DataBindings.Add(New System.Windows.Forms.Binding("Text", ModStart.Positionen.bs_InternePositionsdaten, "ExternerBestCode", True))

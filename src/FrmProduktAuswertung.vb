@@ -29,7 +29,7 @@ Public Class FrmProduktAuswertung
         iJahr = Today.Year
         iStartJahr = 1996
         CmbJahr.Items.Clear()
-        ' The blank first entry means "no year filter", which is tested as empty text at 428. The
+        ' The blank first entry means "no year filter", which the search tests as empty text. The
         ' years run from the current one down to 1996, so there are (current year − 1995) year
         ' entries.
         CmbJahr.Items.Add("")
