@@ -142,7 +142,7 @@ Partial Class FrmKundenverwaltung
         Me.TxtTelefon = New System.Windows.Forms.TextBox()
         Me.LblTelefon = New System.Windows.Forms.Label()
         Me.TxtMatchcode = New System.Windows.Forms.TextBox()
-        Me.blMatchcode = New System.Windows.Forms.Label()
+        Me.LblMatchcode = New System.Windows.Forms.Label()
         Me.TxtZusatz2 = New System.Windows.Forms.TextBox()
         Me.LblZusatz2 = New System.Windows.Forms.Label()
         Me.TxtZusatz1 = New System.Windows.Forms.TextBox()
@@ -270,7 +270,7 @@ Partial Class FrmKundenverwaltung
         Me.TPKundenstamm.Controls.Add(Me.TxtTelefon)
         Me.TPKundenstamm.Controls.Add(Me.LblTelefon)
         Me.TPKundenstamm.Controls.Add(Me.TxtMatchcode)
-        Me.TPKundenstamm.Controls.Add(Me.blMatchcode)
+        Me.TPKundenstamm.Controls.Add(Me.LblMatchcode)
         Me.TPKundenstamm.Controls.Add(Me.TxtZusatz2)
         Me.TPKundenstamm.Controls.Add(Me.LblZusatz2)
         Me.TPKundenstamm.Controls.Add(Me.TxtZusatz1)
@@ -1543,15 +1543,15 @@ Partial Class FrmKundenverwaltung
         Me.TxtMatchcode.Size = New System.Drawing.Size(271, 22)
         Me.TxtMatchcode.TabIndex = 94
         '
-        'blMatchcode
+        'LblMatchcode
         '
-        Me.blMatchcode.AutoSize = True
-        Me.blMatchcode.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.blMatchcode.Location = New System.Drawing.Point(16, 34)
-        Me.blMatchcode.Name = "blMatchcode"
-        Me.blMatchcode.Size = New System.Drawing.Size(75, 16)
-        Me.blMatchcode.TabIndex = 93
-        Me.blMatchcode.Text = "Matchcode"
+        Me.LblMatchcode.AutoSize = True
+        Me.LblMatchcode.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LblMatchcode.Location = New System.Drawing.Point(16, 34)
+        Me.LblMatchcode.Name = "LblMatchcode"
+        Me.LblMatchcode.Size = New System.Drawing.Size(75, 16)
+        Me.LblMatchcode.TabIndex = 93
+        Me.LblMatchcode.Text = "Matchcode"
         '
         'TxtZusatz2
         '

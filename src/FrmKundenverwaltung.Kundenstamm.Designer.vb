@@ -45,7 +45,7 @@ Partial Class FrmKundenverwaltung
     Friend WithEvents LblKdId As System.Windows.Forms.Label
     Friend WithEvents TxtOrt As System.Windows.Forms.TextBox
     Friend WithEvents TxtMatchcode As System.Windows.Forms.TextBox
-    Friend WithEvents blMatchcode As System.Windows.Forms.Label
+    Friend WithEvents LblMatchcode As System.Windows.Forms.Label
     Friend WithEvents TxtZusatz2 As System.Windows.Forms.TextBox
     Friend WithEvents LblZusatz2 As System.Windows.Forms.Label
     Friend WithEvents TxtZusatz1 As System.Windows.Forms.TextBox
