@@ -4,8 +4,7 @@ Module ModStart
     ''' <summary>
     ''' Folder of the running executable; declared without a type, so held as Object.
     ''' </summary>
-    Private sPath = My.Application.Info.DirectoryPath 'Startpfad ermitteln
-    Public _StartPfad = sPath
+    Public _StartPfad = My.Application.Info.DirectoryPath 'Startpfad ermitteln
     Public Const pw As String = "YOUR_PASSWORD"
 #End Region
 
