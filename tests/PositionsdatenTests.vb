@@ -31,7 +31,7 @@ Public Class PositionsdatenTests
     End Sub
 
     <Fact>
-    Public Sub MakierteZeile_BereichUndNeueHauptpositionen()
+    Public Sub MarkierteZeile_BereichUndNeueHauptpositionen()
         Dim g As DataGridView = Grid("001", "001.01", "002", "003")
         g.SelectionMode = DataGridViewSelectionMode.FullRowSelect
         Using f As New Form
@@ -90,7 +90,7 @@ Public Class PositionsdatenTests
     End Sub
 
     <Fact>
-    Public Sub ResetPositonsdaten_LeertDieFelder()
+    Public Sub ResetPositionsdaten_LeertDieFelder()
         Positionen.Artikelbezeichnung = "Pumpe"
         Positionen.Menge = 3
         Positionen.PosId = "7"
